@@ -1,0 +1,59 @@
+Namespace Altinn_CorrespondenceExternalBasic
+
+    ''' <summary>
+    ''' The values start at 1, so a field of this type left at zero holds no named member.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"), _
+     System.Runtime.Serialization.DataContractAttribute(Name:="AttachmentFunctionType", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Subscription/2009/10")> _
+    Public Enum AttachmentFunctionType As Integer
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        Unspecified = 1
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        Invoice = 2
+    End Enum
+
+    ''' <summary>
+    ''' Data contract serialization sends members by name, so renaming a member changes what goes
+    ''' over the wire. The numbers matter only in local code.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"), _
+     System.Runtime.Serialization.DataContractAttribute(Name:="CorrespondenceStatusTypeV2", [Namespace]:="http://schemas.altinn.no/services/serviceEntity/2010/10")> _
+    Public Enum CorrespondenceStatusTypeV2 As Integer
+
+        ''' <summary>
+        ''' The name is bracketed because Default is a VB keyword. Zero is also the value an unset
+        ''' field of this type holds.
+        ''' </summary>
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        [Default] = 0
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        Created = 1
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        Read = 2
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        Replied = 3
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        ChangedByGovAgency = 4
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        ChangedByUser = 5
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        Confirmed = 6
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        DeletedByUser = 7
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        DeletedByAltinn = 8
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        Archived = 9
+    End Enum
+End Namespace

@@ -1,0 +1,93 @@
+Imports System.Xml
+Imports System.IO
+Imports System.Xml.Serialization
+Imports System.ServiceModel
+
+Namespace GetPrefillBasic
+    <System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)> _
+    Public Class ttGetPrefillBasic
+
+        ''' <summary>
+        ''' ttGetPrefill never re-copies any of these. Every call uses the values ttInterface held
+        ''' when these fields were first initialized.
+        ''' </summary>
+        Protected Friend Shared _ttSystemID As String = ttInterface._ttSystemID
+        Protected Friend Shared _SystemName As String = ttInterface._SystemName
+        Protected Friend Shared _SystemPW As String = ttInterface._SystemPW
+
+        Protected Friend Shared _ttUserID As String = ttInterface._ttUserID
+        Protected Friend Shared _ttPassWD As String = ttInterface._ttPassWD
+        Protected Friend Shared _ttPinCode As String = ttInterface._ttPinCode
+        Protected Friend Shared _ttAuthMethod As String = ttInterface._ttAuthMethod
+
+        Protected Friend Shared _ttOrganisasjonsNr As String = ttInterface._ttOrganisasjonsNr
+
+        Protected Friend Shared _ttServiceCode As String = ttInterface._ttServiceCode
+        Protected Friend Shared _ttSeerviceEdition As Integer = ttInterface._ttServiceEdition
+
+
+        ''' <summary>
+        ''' Returns the prefill form tasks as XML, "Empty", or an exception message. Any exception
+        ''' is caught.
+        ''' </summary>
+        Public Shared Function ttGetPrefill() As String
+
+
+            Dim endpt As New EndpointAddress("https://www.altinn.no/ServiceEngineExternal/PrefillEUSexternalBasic.svc")
+            Dim webBinding As New BasicHttpBinding
+            webBinding.Security.Mode = BasicHttpSecurityMode.Transport
+            Dim binding As System.ServiceModel.Channels.Binding = webBinding
+
+            Try
+                Dim wcfClientCorr As New Altinn_GetPrefillDataBasicV2.PreFillEUSExternalBasicClient(binding, endpt)
+
+                Dim preFillRequestBEList As New Altinn_GetPrefillDataBasicV2.PreFillRequestBEList
+                Dim prefillData As New Altinn_GetPrefillDataBasicV2.PrefillDataBEv2
+                Dim prefillAllDataV2 As Boolean = True
+
+                'Bruker GetPrefillDataBasicV2 for å returnere checkboxfields
+                prefillData = wcfClientCorr.GetPrefillDataBasicV2(_SystemName, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, _ttOrganisasjonsNr, _ttServiceCode, _ttSeerviceEdition, preFillRequestBEList, prefillAllDataV2)
+
+                Dim prefillformtaskbe As New Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
+
+                ' If the service returns Nothing, this line throws, and the caught message is
+                ' returned.
+                If prefillData.PrefillDataFound Then
+                    prefillformtaskbe = prefillData.PreFillFormTaskBEList
+                Else
+
+                    ' The same literal "Empty" is returned here and when the task list is Nothing,
+                    ' so callers cannot tell the two cases apart.
+                    Return "Empty"
+                End If
+
+
+                If Not prefillformtaskbe Is Nothing Then
+
+
+                    Dim xml As String
+                    Dim serializer As XmlSerializer
+                    Dim ns As StringWriter
+
+                    serializer = New XmlSerializer(prefillformtaskbe.GetType)
+                    ns = New StringWriter
+
+                    ' Writing to a StringWriter makes the XML declaration say utf-16.
+                    serializer.Serialize(ns, prefillformtaskbe)
+
+                    xml = ns.ToString
+                    Return xml
+                Else
+                    Return "Empty"
+                End If
+
+
+            Catch e As System.Exception
+                Return e.Message
+            End Try
+
+        End Function
+
+
+    End Class
+End Namespace
