@@ -311,22 +311,6 @@ Namespace Altinn_CorrespondenceExternalBasic
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal endpointConfigurationName As String)
-            MyBase.New(endpointConfigurationName)
-        End Sub
-        
-        ''' <summary>
-        ''' remoteAddress replaces the address in the named endpoint configuration. The binding and
-        ''' behaviors still come from that configuration.
-        ''' </summary>
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
         ''' <summary>
         ''' Binding and address are supplied in code, so no endpoint element is looked up in
         ''' configuration.

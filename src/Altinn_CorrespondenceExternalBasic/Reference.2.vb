@@ -753,4 +753,106 @@ Namespace Altinn_CorrespondenceExternalBasic
         End Sub
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="AttachmentBEV2List", [Namespace]:="http://www.altinn.no/services/ServiceEngine/ReporteeElementList/2010/10", ItemName:="AttachmentBEV2"),  _
+     System.SerializableAttribute()>  _
+    Public Class AttachmentBEV2List
+        Inherits System.Collections.Generic.List(Of AttachmentBEV2)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="CorrespondenceLinkBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Correspondence/2009/10", ItemName:="CorrespondenceLink"),  _
+     System.SerializableAttribute()>  _
+    Public Class CorrespondenceLinkBEList
+        Inherits System.Collections.Generic.List(Of CorrespondenceLink)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="InternalNotificationBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Notification/2009/10", ItemName:="InternalNotification"),  _
+     System.SerializableAttribute()>  _
+    Public Class InternalNotificationBEList
+        Inherits System.Collections.Generic.List(Of InternalNotification)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="InternalReceiverEndPointBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Notification/2009/10", ItemName:="InternalReceiverEndPoint"),  _
+     System.SerializableAttribute()>  _
+    Public Class InternalReceiverEndPointBEList
+        Inherits System.Collections.Generic.List(Of InternalReceiverEndPoint)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="TextTokenSubstitutionBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Notification/2009/10", ItemName:="TextToken"),  _
+     System.SerializableAttribute()>  _
+    Public Class TextTokenSubstitutionBEList
+        Inherits System.Collections.Generic.List(Of TextToken)
+    End Class
+    
+    ''' <summary>
+    ''' Result of ArchiveCorrespondenceForEndUserSystemBasic; no job reads its members.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="Receipt", [Namespace]:="http://schemas.altinn.no/services/Intermediary/Receipt/2009/10"),  _
+     System.SerializableAttribute()>  _
+    Public Class Receipt
+        Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
+        
+        <System.NonSerializedAttribute()>  _
+        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+        
+        <Global.System.ComponentModel.BrowsableAttribute(false)>  _
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+            Get
+                Return Me.extensionDataField
+            End Get
+            Set
+                Me.extensionDataField = value
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+    
+    ''' <summary>
+    ''' Result of the first-generation GetCorrespondenceForEndUserSystemsBasic; its schema was not found.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="CorrespondenceForEndUserSystem", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Correspondence/2009/10"),  _
+     System.SerializableAttribute()>  _
+    Public Class CorrespondenceForEndUserSystem
+        Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
+        
+        <System.NonSerializedAttribute()>  _
+        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+        
+        <Global.System.ComponentModel.BrowsableAttribute(false)>  _
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+            Get
+                Return Me.extensionDataField
+            End Get
+            Set
+                Me.extensionDataField = value
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+    
 End Namespace

@@ -16,7 +16,7 @@ Namespace Altinn_CorrespondenceExternalBasic
         ''' service fault arrives as a plain FaultException.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/Test", ReplyAction:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestResponse"), _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")> _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_CorrespondenceExternalBasic.AltinnFault), Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")> _
         Function Test(ByVal request As TestRequest) As TestResponse
 
         ''' <summary>
@@ -33,7 +33,7 @@ Namespace Altinn_CorrespondenceExternalBasic
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExternalBasi"& _
             "c/ArchiveCorrespondenceForEndUserSystemBasic", ReplyAction:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/ArchiveCorrespondenceForEndUserSystemBasicResponse"), _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_CorrespondenceExternalBasic.AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/ArchiveCorrespondenceForEndUserSystemBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")> _
         Function ArchiveCorrespondenceForEndUserSystemBasic(ByVal request As ArchiveCorrespondenceForEndUserSystemBasicRequest) As ArchiveCorrespondenceForEndUserSystemBasicResponse
 
@@ -51,7 +51,7 @@ Namespace Altinn_CorrespondenceExternalBasic
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExternalBasi"& _
             "c/DeleteCorrespondenceBasic", ReplyAction:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/DeleteCorrespondenceBasicResponse"), _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_CorrespondenceExternalBasic.AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/DeleteCorrespondenceBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")> _
         Sub DeleteCorrespondenceBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal reporteeElementID As Integer)
 
@@ -71,7 +71,7 @@ Namespace Altinn_CorrespondenceExternalBasic
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExternalBasi"& _
             "c/GetCorrespondenceForEndUserSystemsBasic", ReplyAction:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/GetCorrespondenceForEndUserSystemsBasicResponse"), _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_CorrespondenceExternalBasic.AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/GetCorrespondenceForEndUserSystemsBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")> _
         Function GetCorrespondenceForEndUserSystemsBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal correspondenceID As Integer, ByVal languageID As Integer) As CorrespondenceForEndUserSystem
 
@@ -83,7 +83,7 @@ Namespace Altinn_CorrespondenceExternalBasic
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExternalBasi"& _
             "c/GetCorrespondenceForEndUserSystemsBasicV2", ReplyAction:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/GetCorrespondenceForEndUserSystemsBasicV2Response"), _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_CorrespondenceExternalBasic.AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/GetCorrespondenceForEndUserSystemsBasicV2AltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")> _
         Function GetCorrespondenceForEndUserSystemsBasicV2(ByVal request As GetCorrespondenceForEndUserSystemsBasicV2Request) As GetCorrespondenceForEndUserSystemsBasicV2Response
 
@@ -99,7 +99,7 @@ Namespace Altinn_CorrespondenceExternalBasic
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExternalBasi"& _
             "c/SaveCorrespondenceConfirmationBasic", ReplyAction:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/SaveCorrespondenceConfirmationBasicResponse"), _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_CorrespondenceExternalBasic.AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespondenceExter"& _
             "nalBasic/SaveCorrespondenceConfirmationBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")> _
         Sub SaveCorrespondenceConfirmationBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal reporteeElementID As Integer)
 
@@ -108,6 +108,164 @@ Namespace Altinn_CorrespondenceExternalBasic
             "nalBasic/SaveCorrespondenceConfirmationBasicResponse")>  _
         Function SaveCorrespondenceConfirmationBasicAsync(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal reporteeElementID As Integer) As System.Threading.Tasks.Task
     End Interface
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="Test", WrapperNamespace:="http://www.altinn.no/services/2009/10", IsWrapped:=true)>  _
+    Partial Public Class TestRequest
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="TestResponse", WrapperNamespace:="http://www.altinn.no/services/2009/10", IsWrapped:=true)>  _
+    Partial Public Class TestResponse
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class ArchiveCorrespondenceForEndUserSystemBasicRequest
+
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ArchiveCorrespondenceForEndUserSystemBasic", [Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10", Order:=0)>  _
+        Public Body As ArchiveCorrespondenceForEndUserSystemBasicRequestBody
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10")>  _
+    Partial Public Class ArchiveCorrespondenceForEndUserSystemBasicRequestBody
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public systemUserName As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=1)>  _
+        Public systemPassword As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=2)>  _
+        Public userSSN As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=3)>  _
+        Public userPassword As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=4)>  _
+        Public userPinCode As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=5)>  _
+        Public authMethod As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=6)>  _
+        Public CorrespondenceID As Integer
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class ArchiveCorrespondenceForEndUserSystemBasicResponse
+
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ArchiveCorrespondenceForEndUserSystemBasicResponse", [Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10", Order:=0)>  _
+        Public Body As ArchiveCorrespondenceForEndUserSystemBasicResponseBody
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10")>  _
+    Partial Public Class ArchiveCorrespondenceForEndUserSystemBasicResponseBody
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public ArchiveCorrespondenceForEndUserSystemBasicResult As Receipt
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class GetCorrespondenceForEndUserSystemsBasicV2Request
+
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetCorrespondenceForEndUserSystemsBasicV2", [Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10", Order:=0)>  _
+        Public Body As GetCorrespondenceForEndUserSystemsBasicV2RequestBody
+
+        Public Sub New()
+            MyBase.New
+        End Sub
+
+        Public Sub New(ByVal Body As GetCorrespondenceForEndUserSystemsBasicV2RequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10")>  _
+    Partial Public Class GetCorrespondenceForEndUserSystemsBasicV2RequestBody
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public systemUserName As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=1)>  _
+        Public systemPassword As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=2)>  _
+        Public userSSN As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=3)>  _
+        Public userPassword As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=4)>  _
+        Public userPinCode As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=5)>  _
+        Public authMethod As String
+
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=6)>  _
+        Public correspondenceID As Integer
+
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=7)>  _
+        Public languageID As Integer
+
+        Public Sub New()
+            MyBase.New
+        End Sub
+
+        Public Sub New(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal correspondenceID As Integer, ByVal languageID As Integer)
+            MyBase.New
+            Me.systemUserName = systemUserName
+            Me.systemPassword = systemPassword
+            Me.userSSN = userSSN
+            Me.userPassword = userPassword
+            Me.userPinCode = userPinCode
+            Me.authMethod = authMethod
+            Me.correspondenceID = correspondenceID
+            Me.languageID = languageID
+        End Sub
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class GetCorrespondenceForEndUserSystemsBasicV2Response
+
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetCorrespondenceForEndUserSystemsBasicV2Response", [Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10", Order:=0)>  _
+        Public Body As GetCorrespondenceForEndUserSystemsBasicV2ResponseBody
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10")>  _
+    Partial Public Class GetCorrespondenceForEndUserSystemsBasicV2ResponseBody
+
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public GetCorrespondenceForEndUserSystemsBasicV2Result As CorrespondenceForEndUserSystemV2
+    End Class
 
     ''' <summary>
     ''' Enum members serialize by name. Renaming a member breaks the exchange, while the numbers

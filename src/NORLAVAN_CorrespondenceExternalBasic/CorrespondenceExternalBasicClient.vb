@@ -19,22 +19,6 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal endpointConfigurationName As String)
-            MyBase.New(endpointConfigurationName)
-        End Sub
-        
-        ''' <summary>
-        ''' The remote address replaces the address in the named configuration entry. Binding and
-        ''' behaviors still come from that entry.
-        ''' </summary>
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
         ''' <summary>
         ''' Reads no configuration; the binding and address come entirely from code.
         ''' </summary>
@@ -47,7 +31,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         ''' is created on the first use of Channel.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function Test(ByVal request As TestRequest) As TestResponse Implements ICorrespondenceExternalBasic.Test
+        Public Function Test(ByVal request As Altinn_CorrespondenceExternalBasic.TestRequest) As Altinn_CorrespondenceExternalBasic.TestResponse Implements ICorrespondenceExternalBasic.Test
             Return MyBase.Channel.Test(request)
         End Function
         
@@ -56,12 +40,12 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         ''' exception when the call fails.
         ''' </summary>
         Public Sub Test()
-            Dim inValue As TestRequest = New TestRequest()
-            Dim retVal As TestResponse = CType(Me,ICorrespondenceExternalBasic).Test(inValue)
+            Dim inValue As Altinn_CorrespondenceExternalBasic.TestRequest = New Altinn_CorrespondenceExternalBasic.TestRequest()
+            Dim retVal As Altinn_CorrespondenceExternalBasic.TestResponse = CType(Me,ICorrespondenceExternalBasic).Test(inValue)
         End Sub
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function ArchiveCorrespondenceForEndUserSystemBasic(ByVal request As ArchiveCorrespondenceForEndUserSystemBasicRequest) As ArchiveCorrespondenceForEndUserSystemBasicResponse Implements ICorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasic
+        Public Function ArchiveCorrespondenceForEndUserSystemBasic(ByVal request As Altinn_CorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasicRequest) As Altinn_CorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasicResponse Implements ICorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasic
             Return MyBase.Channel.ArchiveCorrespondenceForEndUserSystemBasic(request)
         End Function
         
@@ -69,9 +53,9 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         ''' Wraps the flat arguments in the message-contract request. The cast invokes the interface
         ''' member, which is the request overload above.
         ''' </summary>
-        Public Function ArchiveCorrespondenceForEndUserSystemBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal CorrespondenceID As Integer) As Receipt
-            Dim inValue As ArchiveCorrespondenceForEndUserSystemBasicRequest = New ArchiveCorrespondenceForEndUserSystemBasicRequest()
-            inValue.Body = New ArchiveCorrespondenceForEndUserSystemBasicRequestBody()
+        Public Function ArchiveCorrespondenceForEndUserSystemBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal CorrespondenceID As Integer) As Altinn_CorrespondenceExternalBasic.Receipt
+            Dim inValue As Altinn_CorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasicRequest = New Altinn_CorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasicRequest()
+            inValue.Body = New Altinn_CorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasicRequestBody()
             inValue.Body.systemUserName = systemUserName
             inValue.Body.systemPassword = systemPassword
             inValue.Body.userSSN = userSSN
@@ -79,7 +63,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
             inValue.Body.userPinCode = userPinCode
             inValue.Body.authMethod = authMethod
             inValue.Body.CorrespondenceID = CorrespondenceID
-            Dim retVal As ArchiveCorrespondenceForEndUserSystemBasicResponse = CType(Me,ICorrespondenceExternalBasic).ArchiveCorrespondenceForEndUserSystemBasic(inValue)
+            Dim retVal As Altinn_CorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasicResponse = CType(Me,ICorrespondenceExternalBasic).ArchiveCorrespondenceForEndUserSystemBasic(inValue)
             Return retVal.Body.ArchiveCorrespondenceForEndUserSystemBasicResult
         End Function
         
@@ -95,18 +79,18 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         ''' The V1 operation takes flat parameters. V2 below takes the same inputs through a request
         ''' wrapper and returns a different type.
         ''' </summary>
-        Public Function GetCorrespondenceForEndUserSystemsBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal correspondenceID As Integer, ByVal languageID As Integer) As CorrespondenceForEndUserSystem Implements ICorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasic
+        Public Function GetCorrespondenceForEndUserSystemsBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal correspondenceID As Integer, ByVal languageID As Integer) As Altinn_CorrespondenceExternalBasic.CorrespondenceForEndUserSystem Implements ICorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasic
             Return MyBase.Channel.GetCorrespondenceForEndUserSystemsBasic(systemUserName, systemPassword, userSSN, userPassword, userPinCode, authMethod, correspondenceID, languageID)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function GetCorrespondenceForEndUserSystemsBasicV2(ByVal request As GetCorrespondenceForEndUserSystemsBasicV2Request) As GetCorrespondenceForEndUserSystemsBasicV2Response Implements ICorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2
+        Public Function GetCorrespondenceForEndUserSystemsBasicV2(ByVal request As Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2Request) As GetCorrespondenceForEndUserSystemsBasicV2Response Implements ICorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2
             Return MyBase.Channel.GetCorrespondenceForEndUserSystemsBasicV2(request)
         End Function
         
         Public Function GetCorrespondenceForEndUserSystemsBasicV2(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal correspondenceID As Integer, ByVal languageID As Integer) As CorrespondenceForEndUserSystemV2
-            Dim inValue As GetCorrespondenceForEndUserSystemsBasicV2Request = New GetCorrespondenceForEndUserSystemsBasicV2Request()
-            inValue.Body = New GetCorrespondenceForEndUserSystemsBasicV2RequestBody()
+            Dim inValue As Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2Request = New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2Request()
+            inValue.Body = New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2RequestBody()
             inValue.Body.systemUserName = systemUserName
             inValue.Body.systemPassword = systemPassword
             inValue.Body.userSSN = userSSN

@@ -623,7 +623,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         Private AttachmentDataField() As Byte
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private AttachmentFunctionTypeIDField As AttachmentFunctionType
+        Private AttachmentFunctionTypeIDField As Altinn_CorrespondenceExternalBasic.AttachmentFunctionType
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private AttachmentIDField As Integer
@@ -632,7 +632,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         Private AttachmentNameField As String
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private AttachmentTypeIDField As AttachmentType
+        Private AttachmentTypeIDField As Altinn_CorrespondenceExternalBasic.AttachmentType
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private CreatedByUserIDField As Integer
@@ -689,7 +689,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property AttachmentFunctionTypeID() As AttachmentFunctionType
+        Public Property AttachmentFunctionTypeID() As Altinn_CorrespondenceExternalBasic.AttachmentFunctionType
             Get
                 Return Me.AttachmentFunctionTypeIDField
             End Get
@@ -730,7 +730,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property AttachmentTypeID() As AttachmentType
+        Public Property AttachmentTypeID() As Altinn_CorrespondenceExternalBasic.AttachmentType
             Get
                 Return Me.AttachmentTypeIDField
             End Get
@@ -870,6 +870,30 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
         End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="AttachmentBEV2List", [Namespace]:="http://www.altinn.no/services/ServiceEngine/ReporteeElementList/2010/10", ItemName:="AttachmentBEV2"),  _
+     System.SerializableAttribute()>  _
+    Public Class AttachmentBEV2List
+        Inherits System.Collections.Generic.List(Of AttachmentBEV2)
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="CorrespondenceLinkBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Correspondence/2009/10", ItemName:="CorrespondenceLink"),  _
+     System.SerializableAttribute()>  _
+    Public Class CorrespondenceLinkBEList
+        Inherits System.Collections.Generic.List(Of CorrespondenceLink)
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="InternalNotificationBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Notification/2009/10", ItemName:="InternalNotification"),  _
+     System.SerializableAttribute()>  _
+    Public Class InternalNotificationBEList
+        Inherits System.Collections.Generic.List(Of InternalNotification)
     End Class
     
 End Namespace

@@ -62,7 +62,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/Test", ReplyAction:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestResponse"),  _
          System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
-        Function Test(ByVal request As TestRequest) As TestResponse
+        Function Test(ByVal request As Altinn_CorrespondenceExternalBasic.TestRequest) As Altinn_CorrespondenceExternalBasic.TestResponse
         
         ''' <summary>
         ''' This takes and returns message wrapper types instead of plain parameters. The body shape
@@ -74,7 +74,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
             "sicResponse"),  _
          System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespond"& _ 
             "enceExternalBasic/ArchiveCorrespondenceForEndUserSystemBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
-        Function ArchiveCorrespondenceForEndUserSystemBasic(ByVal request As ArchiveCorrespondenceForEndUserSystemBasicRequest) As ArchiveCorrespondenceForEndUserSystemBasicResponse
+        Function ArchiveCorrespondenceForEndUserSystemBasic(ByVal request As Altinn_CorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasicRequest) As Altinn_CorrespondenceExternalBasic.ArchiveCorrespondenceForEndUserSystemBasicResponse
         
         ''' <summary>
         ''' The method is a Sub but declares a ReplyAction and is not one-way. The caller still
@@ -97,7 +97,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
             "ponse"),  _
          System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespond"& _ 
             "enceExternalBasic/GetCorrespondenceForEndUserSystemsBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
-        Function GetCorrespondenceForEndUserSystemsBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal correspondenceID As Integer, ByVal languageID As Integer) As CorrespondenceForEndUserSystem
+        Function GetCorrespondenceForEndUserSystemsBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal correspondenceID As Integer, ByVal languageID As Integer) As Altinn_CorrespondenceExternalBasic.CorrespondenceForEndUserSystem
         
         ''' <summary>
         ''' The V2 operation has its own Action and wrapper types. Switching between this and
@@ -109,7 +109,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
             "esponse"),  _
          System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10/ICorrespond"& _ 
             "enceExternalBasic/GetCorrespondenceForEndUserSystemsBasicV2AltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
-        Function GetCorrespondenceForEndUserSystemsBasicV2(ByVal request As GetCorrespondenceForEndUserSystemsBasicV2Request) As GetCorrespondenceForEndUserSystemsBasicV2Response
+        Function GetCorrespondenceForEndUserSystemsBasicV2(ByVal request As Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2Request) As GetCorrespondenceForEndUserSystemsBasicV2Response
         
         ''' <summary>
         ''' This has the same seven parameters as DeleteCorrespondenceBasic. The two calls differ
@@ -123,6 +123,26 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
             "enceExternalBasic/SaveCorrespondenceConfirmationBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
         Sub SaveCorrespondenceConfirmationBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal reporteeElementID As Integer)
     End Interface
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class GetCorrespondenceForEndUserSystemsBasicV2Response
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetCorrespondenceForEndUserSystemsBasicV2Response", [Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10", Order:=0)>  _
+        Public Body As GetCorrespondenceForEndUserSystemsBasicV2ResponseBody
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10")>  _
+    Partial Public Class GetCorrespondenceForEndUserSystemsBasicV2ResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public GetCorrespondenceForEndUserSystemsBasicV2Result As CorrespondenceForEndUserSystemV2
+    End Class
     
     ''' <summary>
     ''' The values are not contiguous. Over the wire the member name is sent, so the numbers matter

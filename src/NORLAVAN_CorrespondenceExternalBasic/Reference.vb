@@ -29,7 +29,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         Private AttachmentDataField() As Byte
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private AttachmentFunctionTypeIDField As AttachmentFunctionType
+        Private AttachmentFunctionTypeIDField As Altinn_CorrespondenceExternalBasic.AttachmentFunctionType
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private AttachmentIDField As Integer
@@ -38,7 +38,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         Private AttachmentNameField As String
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private AttachmentTypeIDField As AttachmentType
+        Private AttachmentTypeIDField As Altinn_CorrespondenceExternalBasic.AttachmentType
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private CreatedDateTimeField As Date
@@ -92,7 +92,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property AttachmentFunctionTypeID() As AttachmentFunctionType
+        Public Property AttachmentFunctionTypeID() As Altinn_CorrespondenceExternalBasic.AttachmentFunctionType
             Get
                 Return Me.AttachmentFunctionTypeIDField
             End Get
@@ -138,7 +138,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property AttachmentTypeID() As AttachmentType
+        Public Property AttachmentTypeID() As Altinn_CorrespondenceExternalBasic.AttachmentType
             Get
                 Return Me.AttachmentTypeIDField
             End Get
@@ -505,7 +505,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         Private SentDateTimeField As System.Nullable(Of Date)
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private TransportIdField As System.Nullable(Of TransportType)
+        Private TransportIdField As System.Nullable(Of Altinn_CorrespondenceExternalBasic.TransportType)
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
         Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
@@ -550,7 +550,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property TransportId() As System.Nullable(Of TransportType)
+        Public Property TransportId() As System.Nullable(Of Altinn_CorrespondenceExternalBasic.TransportType)
             Get
                 Return Me.TransportIdField
             End Get
