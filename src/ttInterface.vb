@@ -444,6 +444,17 @@ Public Class ttInterface
     End Function
 
     ''' <summary>
+    ''' Address of an Altinn service: the path on the host that the environment variable
+    ''' ALTINN_URL names (scheme and host, e.g. https://localhost:5443), else on
+    ''' https://www.altinn.no. Read on every call.
+    ''' </summary>
+    Protected Friend Shared Function ttAltinnUrl(ByVal path As String) As String
+        Dim host As String = Environment.GetEnvironmentVariable("ALTINN_URL")
+        If host = "" Then host = "https://www.altinn.no"
+        Return host.TrimEnd("/"c) & path
+    End Function
+
+    ''' <summary>
     ''' Interface declaration for talmeLio.
     ''' </summary>
     ''' <remarks>

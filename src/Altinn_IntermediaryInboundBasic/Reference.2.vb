@@ -13,7 +13,7 @@ Namespace Altinn_IntermediaryInboundBasic
         ''' IAltinnContractBase action. It must not be renamed to follow this interface.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/Test", ReplyAction:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestResponse"),  _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_IntermediaryInboundBasic.AltinnFault), Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
         Function Test(ByVal request As TestRequest) As TestResponse
 
         ''' <summary>
@@ -30,7 +30,7 @@ Namespace Altinn_IntermediaryInboundBasic
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/CompleteAndSignShipmentBasic", ReplyAction:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/CompleteAndSignShipmentBasicResponse"),  _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_IntermediaryInboundBasic.AltinnFault), Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/CompleteAndSignShipmentBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
         Function CompleteAndSignShipmentBasic(ByVal request As CompleteAndSignShipmentBasicRequest) As CompleteAndSignShipmentBasicResponse
 
@@ -47,7 +47,7 @@ Namespace Altinn_IntermediaryInboundBasic
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/GetAltinnSubmissionStatusBasic", ReplyAction:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/GetAltinnSubmissionStatusBasicResponse"),  _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_IntermediaryInboundBasic.AltinnFault), Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/GetAltinnSubmissionStatusBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
         Function GetAltinnSubmissionStatusBasic(ByVal systemUserName As String, ByVal systemPassword As String) As Integer
 
@@ -59,7 +59,7 @@ Namespace Altinn_IntermediaryInboundBasic
         <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/SubmitFormTaskBasic", ReplyAction:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/SubmitFormTaskBasicResponse"),  _
-         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
+         System.ServiceModel.FaultContractAttribute(GetType(NORLAVAN_IntermediaryInboundBasic.AltinnFault), Action:="http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10/IIntermediar"& _
             "yInboundExternalBasic/SubmitFormTaskBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
         Function SubmitFormTaskBasic(ByVal request As SubmitFormTaskBasicRequest) As SubmitFormTaskBasicResponse
 

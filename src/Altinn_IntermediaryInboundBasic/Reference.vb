@@ -121,18 +121,6 @@ Namespace Altinn_IntermediaryInboundBasic
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal endpointConfigurationName As String)
-            MyBase.New(endpointConfigurationName)
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
         ''' <summary>
         ''' Takes the binding and address directly, so no configuration entry is needed.
         ''' </summary>
@@ -173,7 +161,7 @@ Namespace Altinn_IntermediaryInboundBasic
         ''' <summary>
         ''' All credentials and the PIN code are placed in the message body, not in headers.
         ''' </summary>
-        Public Function CompleteAndSignShipmentBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal reporteeElementId As Integer, ByVal signatures() As Signature, ByVal languageId As Integer) As ReceiptExternalBE
+        Public Function CompleteAndSignShipmentBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal reporteeElementId As Integer, ByVal signatures() As NORLAVAN_IntermediaryInboundBasic.Signature, ByVal languageId As Integer) As ReceiptExternalBE
             Dim inValue As CompleteAndSignShipmentBasicRequest = New CompleteAndSignShipmentBasicRequest()
             inValue.Body = New CompleteAndSignShipmentBasicRequestBody()
             inValue.Body.systemUserName = systemUserName
@@ -199,7 +187,7 @@ Namespace Altinn_IntermediaryInboundBasic
         ''' Unlike the synchronous overload, this returns the whole response wrapper. Callers must
         ''' read Body.CompleteAndSignShipmentBasicResult themselves.
         ''' </summary>
-        Public Function CompleteAndSignShipmentBasicAsync(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal reporteeElementId As Integer, ByVal signatures() As Signature, ByVal languageId As Integer) As System.Threading.Tasks.Task(Of CompleteAndSignShipmentBasicResponse)
+        Public Function CompleteAndSignShipmentBasicAsync(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal reporteeElementId As Integer, ByVal signatures() As NORLAVAN_IntermediaryInboundBasic.Signature, ByVal languageId As Integer) As System.Threading.Tasks.Task(Of CompleteAndSignShipmentBasicResponse)
             Dim inValue As CompleteAndSignShipmentBasicRequest = New CompleteAndSignShipmentBasicRequest()
             inValue.Body = New CompleteAndSignShipmentBasicRequestBody()
             inValue.Body.systemUserName = systemUserName

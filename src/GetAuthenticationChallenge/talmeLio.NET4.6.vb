@@ -17,7 +17,7 @@ Public Class talmeLio
     Public Shared Function ttAuthenticate(Optional ByRef mess As String = "", Optional ByRef valFrom As String = "", Optional ByRef valTo As String = "") As String
         Dim MyReturn As String = ""
         Dim binding = New BasicHttpBinding()
-        Dim endpointAddress = New EndpointAddress("https://www.altinn.no/AuthenticationExternal/SystemAuthentication.svc")
+        Dim endpointAddress = New EndpointAddress(ttInterface.ttAltinnUrl("/AuthenticationExternal/SystemAuthentication.svc"))
 
         ' Transport mode is required for the https address, because the default mode rejects that
         ' scheme.

@@ -26,7 +26,7 @@ Namespace GetCorrespondenceList
         ''' </summary>
         Public Shared Function ttGetCorrespondence(ByVal corrID As Integer) As String
 
-            Dim endpt As New EndpointAddress("https://www.altinn.no/ServiceEngineExternal/CorrespondenceExternalBasic.svc")
+            Dim endpt As New EndpointAddress(ttInterface.ttAltinnUrl("/ServiceEngineExternal/CorrespondenceExternalBasic.svc"))
             Dim webBinding As New BasicHttpBinding
             webBinding.Security.Mode = BasicHttpSecurityMode.Transport
 

@@ -33,7 +33,7 @@ Namespace GetPrefillBasic
         Public Shared Function ttGetPrefill() As String
 
 
-            Dim endpt As New EndpointAddress("https://www.altinn.no/ServiceEngineExternal/PrefillEUSexternalBasic.svc")
+            Dim endpt As New EndpointAddress(ttInterface.ttAltinnUrl("/ServiceEngineExternal/PrefillEUSexternalBasic.svc"))
             Dim webBinding As New BasicHttpBinding
             webBinding.Security.Mode = BasicHttpSecurityMode.Transport
             Dim binding As System.ServiceModel.Channels.Binding = webBinding

@@ -22,7 +22,7 @@ Namespace GetReceiptBasic
         ''' </summary>
         Public Shared Function ttGetReceipt(ByVal rID As Integer) As String
 
-            Dim endpt As New EndpointAddress("https://www.altinn.no/IntermediaryExternal/ReceiptExternalBasic.svc")
+            Dim endpt As New EndpointAddress(ttInterface.ttAltinnUrl("/IntermediaryExternal/ReceiptExternalBasic.svc"))
             Dim webBinding As New BasicHttpBinding
             webBinding.Security.Mode = BasicHttpSecurityMode.Transport
             Try

@@ -19,7 +19,7 @@ Namespace NORLAVAN_SystemAuthentication
         Private MessageField As String
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private StatusField As ChallengeRequestResult
+        Private StatusField As Altinn_SystemAuthentication.ChallengeRequestResult
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private ValidFromField As Date
@@ -51,7 +51,7 @@ Namespace NORLAVAN_SystemAuthentication
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property Status() As ChallengeRequestResult
+        Public Property Status() As Altinn_SystemAuthentication.ChallengeRequestResult
             Get
                 Return Me.StatusField
             End Get

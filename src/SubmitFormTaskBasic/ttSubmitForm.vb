@@ -50,7 +50,7 @@ Namespace SubmitFormTaskBasic
             Dim XMLData As String = ""
             Dim ent64 As String = ""
 
-            Dim endpt As New EndpointAddress("https://www.altinn.no/IntermediaryExternal/IntermediaryInboundBasic.svc")
+            Dim endpt As New EndpointAddress(ttInterface.ttAltinnUrl("/IntermediaryExternal/IntermediaryInboundBasic.svc"))
             Dim webBinding As New BasicHttpBinding
 
             REM Setter opp variable for meldingsutvekslingen
