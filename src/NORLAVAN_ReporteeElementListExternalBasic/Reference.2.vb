@@ -811,5 +811,29 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
     Public Class ReporteeElementBEV2Lis
         Inherits System.Collections.Generic.List(Of ReporteeElementBEV2)
     End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="FormSetElementBEList", [Namespace]:="http://www.altinn.no/services/ServiceEngine/ReporteeElementList/2009/10", ItemName:="FormSetElementBE"),  _
+     System.SerializableAttribute()>  _
+    Public Class FormSetElementBEList
+        Inherits System.Collections.Generic.List(Of FormSetElementBE)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="FormSetElementExternalBEV2List", [Namespace]:="http://www.altinn.no/services/ServiceEngine/ReporteeElementList/2010/10", ItemName:="FormSetElementBEV2"),  _
+     System.SerializableAttribute()>  _
+    Public Class FormSetElementExternalBEV2List
+        Inherits System.Collections.Generic.List(Of FormSetElementBEV2)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="ReporteeElementBEList", [Namespace]:="http://www.altinn.no/services/ServiceEngine/ReporteeElementList/2009/10", ItemName:="ReporteeElementBE"),  _
+     System.SerializableAttribute()>  _
+    Public Class ReporteeElementBEList
+        Inherits System.Collections.Generic.List(Of ReporteeElementBE)
+    End Class
 
 End Namespace

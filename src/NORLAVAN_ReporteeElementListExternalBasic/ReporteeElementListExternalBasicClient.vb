@@ -17,18 +17,6 @@ Public Class ReporteeElementListExternalBasicClient
         MyBase.New()
     End Sub
 
-    Public Sub New(ByVal endpointConfigurationName As String)
-        MyBase.New(endpointConfigurationName)
-    End Sub
-
-    Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
-        MyBase.New(endpointConfigurationName, remoteAddress)
-    End Sub
-
-    Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
-        MyBase.New(endpointConfigurationName, remoteAddress)
-    End Sub
-
     ''' <summary>
     ''' Takes the binding and address from code, so no configuration entry is needed.
     ''' </summary>
