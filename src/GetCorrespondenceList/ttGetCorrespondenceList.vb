@@ -51,14 +51,15 @@ Namespace GetCorrespondenceList
                 Dim actualParameters As New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2RequestBody(_ttSystemID, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, corrID, _ttLanguageID)
                 Dim actualBasicRequest As New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2Request(actualParameters)
 
-                Dim corrlist As New Altinn_CorrespondenceExternalBasic.CorrespondenceV2
+                Dim wcfClient As New Altinn_CorrespondenceExternalBasic.CorrespondenceExternalBasicClient(webBinding, endpt)
+                Dim corrlist = wcfClient.GetCorrespondenceForEndUserSystemsBasicV2(actualBasicRequest).Body.GetCorrespondenceForEndUserSystemsBasicV2Result
                 Dim serializer As Serialization.XmlSerializer
                 Dim ns As IO.StringWriter
                 Dim corrXml As String
 
 
-                Dim ccrp = corrlist.ExtensionData
-                If Not actualParameters Is Nothing Then
+                Dim ccrp = corrlist?.Correspondence
+                If Not ccrp Is Nothing Then
 
 
                     serializer = New Serialization.XmlSerializer(ccrp.GetType)
