@@ -686,4 +686,97 @@ Namespace Altinn_GetPrefillDataBasicV2
         End Sub
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="PreFillFormTaskBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/PreFill/2009/10", ItemName:="PrefillFormTask"),  _
+     System.SerializableAttribute()>  _
+    Public Class PreFillFormTaskBEList
+        Inherits System.Collections.Generic.List(Of PrefillFormTask)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="PrefillAttachmentBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/PreFill/2009/10", ItemName:="PrefillFormTaskAttachment"),  _
+     System.SerializableAttribute()>  _
+    Public Class PrefillAttachmentBEList
+        Inherits System.Collections.Generic.List(Of PrefillFormTaskAttachment)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="AttachmentType", [Namespace]:="http://schemas.altinn.no/services/serviceEntity/2009/10")>  _
+    Public Enum AttachmentType As Integer
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_None = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_pdf = 1
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_msword = 2
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_vnd_ms_excel = 3
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_vnd_oasis_opendocument_text = 4
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_vnd_oasis_opendocument_presentation = 5
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_vnd_oasis_opendocument_spreadsheet = 6
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_rtf = 7
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_vnd_ms_powerpoint = 8
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_postscript = 9
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        application_zip = 10
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        text_plain = 11
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        text_html = 12
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        text_xml = 13
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        text_rtf = 14
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        text_richtext = 15
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        binary_octet_stream = 16
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        not_Applicable = 17
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        MTOM = 18
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        BASE64 = 19
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        image_jpeg = 20
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        image_gif = 21
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        image_bmp = 22
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        formtask_pdf = 23
+    End Enum
+    
 End Namespace

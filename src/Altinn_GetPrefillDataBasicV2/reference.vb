@@ -705,4 +705,51 @@ Namespace Altinn_GetPrefillDataBasicV2
         Inherits System.Collections.Generic.List(Of PrefillFormTaskv2)
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="PrefillFormBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/PreFill/2009/10", ItemName:="PrefillForm"),  _
+     System.SerializableAttribute()>  _
+    Public Class PrefillFormBEList
+        Inherits System.Collections.Generic.List(Of PrefillForm)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="PreFillIdentityFieldBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/PreFill/2009/10", ItemName:="PreFillIdentityFieldBE"),  _
+     System.SerializableAttribute()>  _
+    Public Class PreFillIdentityFieldBEList
+        Inherits System.Collections.Generic.List(Of PreFillIdentityFieldBE)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.CollectionDataContractAttribute(Name:="NotificationBEList", [Namespace]:="http://schemas.altinn.no/services/ServiceEngine/Notification/2009/10", ItemName:="Notification"),  _
+     System.SerializableAttribute()>  _
+    Public Class NotificationBEList
+        Inherits System.Collections.Generic.List(Of Notification)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TransportType", [Namespace]:="http://schemas.altinn.no/serviceengine/formsengine/2009/10")>  _
+    Public Enum TransportType As Integer
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        SMS = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Email = 1
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        IM = 2
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Both = 3
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        SMSPreferred = 4
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        EmailPreferred = 5
+    End Enum
+    
 End Namespace

@@ -49,10 +49,10 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         Private NotificationTypeField As String
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private TextTokensField As TextTokenSubstitutionBEList
+        Private TextTokensField As Altinn_GetPrefillDataBasicV2.TextTokenSubstitutionBEList
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private ReceiverEndPointsField As ReceiverEndPointBEList
+        Private ReceiverEndPointsField As Altinn_GetPrefillDataBasicV2.ReceiverEndPointBEList
 
         ''' <summary>
         ''' On read, the DataContractSerializer stores any elements it does not recognise here, and
@@ -165,11 +165,11 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
 
         <System.Runtime.Serialization.DataMemberAttribute(Order:=6)>  _
-        Public Property TextTokens() As TextTokenSubstitutionBEList
+        Public Property TextTokens() As Altinn_GetPrefillDataBasicV2.TextTokenSubstitutionBEList
             Get
                 Return Me.TextTokensField
             End Get
-            Set(ByVal value As TextTokenSubstitutionBEList)
+            Set(ByVal value As Altinn_GetPrefillDataBasicV2.TextTokenSubstitutionBEList)
                 ' The list is compared by reference. Adding or removing items in the current list
                 ' raises nothing here; only assigning a different list instance does.
                 If (Object.ReferenceEquals(Me.TextTokensField, value) <> True) Then
@@ -180,11 +180,11 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
 
         <System.Runtime.Serialization.DataMemberAttribute(Order:=7)>  _
-        Public Property ReceiverEndPoints() As ReceiverEndPointBEList
+        Public Property ReceiverEndPoints() As Altinn_GetPrefillDataBasicV2.ReceiverEndPointBEList
             Get
                 Return Me.ReceiverEndPointsField
             End Get
-            Set(ByVal value As ReceiverEndPointBEList)
+            Set(ByVal value As Altinn_GetPrefillDataBasicV2.ReceiverEndPointBEList)
                 If (Object.ReferenceEquals(Me.ReceiverEndPointsField, value) <> True) Then
                     Me.ReceiverEndPointsField = value
                     Me.RaisePropertyChanged("ReceiverEndPoints")
@@ -291,7 +291,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         ''' Nullable, so an absent element reads as Nothing rather than as the first enum value.
         ''' </summary>
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private TransportTypeField As System.Nullable(Of TransportType)
+        Private TransportTypeField As System.Nullable(Of Altinn_GetPrefillDataBasicV2.TransportType)
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private ReceiverAddressField As String
@@ -306,11 +306,11 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
 
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property TransportType() As System.Nullable(Of TransportType)
+        Public Property TransportType() As System.Nullable(Of Altinn_GetPrefillDataBasicV2.TransportType)
             Get
                 Return Me.TransportTypeField
             End Get
-            Set(ByVal value As System.Nullable(Of TransportType))
+            Set(ByVal value As System.Nullable(Of Altinn_GetPrefillDataBasicV2.TransportType))
                 ' Nullable.Equals treats Nothing and Nothing as equal and otherwise compares the
                 ' enum values, so clearing an already empty value raises no event.
                 If (Me.TransportTypeField.Equals(value) <> True) Then
@@ -357,7 +357,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PreFillFormTaskBEListField As PreFillFormTaskBEv2List
+        Private PreFillFormTaskBEListField As Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
 
         ''' <summary>
         ''' An absent flag reads as False, the same as an explicit False.
@@ -381,11 +381,11 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
 
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PreFillFormTaskBEList() As PreFillFormTaskBEv2List
+        Public Property PreFillFormTaskBEList() As Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
             Get
                 Return Me.PreFillFormTaskBEListField
             End Get
-            Set(ByVal value As PreFillFormTaskBEv2List)
+            Set(ByVal value As Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List)
                 If (Object.ReferenceEquals(Me.PreFillFormTaskBEListField, value) <> True) Then
                     Me.PreFillFormTaskBEListField = value
                     Me.RaisePropertyChanged("PreFillFormTaskBEList")
@@ -477,16 +477,16 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         Private LargeInboundReferenceField As System.Guid
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PreFillAttachmentsField As PrefillAttachmentBEList
+        Private PreFillAttachmentsField As Altinn_GetPrefillDataBasicV2.PrefillAttachmentBEList
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PreFillFormsField As PrefillFormBEList
+        Private PreFillFormsField As Altinn_GetPrefillDataBasicV2.PrefillFormBEList
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PreFillIdentityFieldsField As PreFillIdentityFieldBEList
+        Private PreFillIdentityFieldsField As Altinn_GetPrefillDataBasicV2.PreFillIdentityFieldBEList
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PrefillNotificationsField As NotificationBEList
+        Private PrefillNotificationsField As Altinn_GetPrefillDataBasicV2.NotificationBEList
 
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private ReceiversReferenceField As String
@@ -583,11 +583,11 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
 
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PreFillAttachments() As PrefillAttachmentBEList
+        Public Property PreFillAttachments() As Altinn_GetPrefillDataBasicV2.PrefillAttachmentBEList
             Get
                 Return Me.PreFillAttachmentsField
             End Get
-            Set(ByVal value As PrefillAttachmentBEList)
+            Set(ByVal value As Altinn_GetPrefillDataBasicV2.PrefillAttachmentBEList)
                 If (Object.ReferenceEquals(Me.PreFillAttachmentsField, value) <> True) Then
                     Me.PreFillAttachmentsField = value
                     Me.RaisePropertyChanged("PreFillAttachments")
@@ -596,11 +596,11 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
 
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PreFillForms() As PrefillFormBEList
+        Public Property PreFillForms() As Altinn_GetPrefillDataBasicV2.PrefillFormBEList
             Get
                 Return Me.PreFillFormsField
             End Get
-            Set(ByVal value As PrefillFormBEList)
+            Set(ByVal value As Altinn_GetPrefillDataBasicV2.PrefillFormBEList)
                 If (Object.ReferenceEquals(Me.PreFillFormsField, value) <> True) Then
                     Me.PreFillFormsField = value
                     Me.RaisePropertyChanged("PreFillForms")
@@ -609,11 +609,11 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
 
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PreFillIdentityFields() As PreFillIdentityFieldBEList
+        Public Property PreFillIdentityFields() As Altinn_GetPrefillDataBasicV2.PreFillIdentityFieldBEList
             Get
                 Return Me.PreFillIdentityFieldsField
             End Get
-            Set(ByVal value As PreFillIdentityFieldBEList)
+            Set(ByVal value As Altinn_GetPrefillDataBasicV2.PreFillIdentityFieldBEList)
                 If (Object.ReferenceEquals(Me.PreFillIdentityFieldsField, value) <> True) Then
                     Me.PreFillIdentityFieldsField = value
                     Me.RaisePropertyChanged("PreFillIdentityFields")
@@ -622,11 +622,11 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
 
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PrefillNotifications() As NotificationBEList
+        Public Property PrefillNotifications() As Altinn_GetPrefillDataBasicV2.NotificationBEList
             Get
                 Return Me.PrefillNotificationsField
             End Get
-            Set(ByVal value As NotificationBEList)
+            Set(ByVal value As Altinn_GetPrefillDataBasicV2.NotificationBEList)
                 If (Object.ReferenceEquals(Me.PrefillNotificationsField, value) <> True) Then
                     Me.PrefillNotificationsField = value
                     Me.RaisePropertyChanged("PrefillNotifications")

@@ -44,16 +44,16 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         Private LargeInboundReferenceField As System.Guid
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PreFillAttachmentsField As PrefillAttachmentBEList
+        Private PreFillAttachmentsField As Altinn_GetPrefillDataBasicV2.PrefillAttachmentBEList
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PreFillFormsField As PrefillFormBEList
+        Private PreFillFormsField As Altinn_GetPrefillDataBasicV2.PrefillFormBEList
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PreFillIdentityFieldsField As PreFillIdentityFieldBEList
+        Private PreFillIdentityFieldsField As Altinn_GetPrefillDataBasicV2.PreFillIdentityFieldBEList
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PrefillNotificationsField As NotificationBEList
+        Private PrefillNotificationsField As Altinn_GetPrefillDataBasicV2.NotificationBEList
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private ReceiversReferenceField As String
@@ -164,7 +164,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PreFillAttachments() As PrefillAttachmentBEList
+        Public Property PreFillAttachments() As Altinn_GetPrefillDataBasicV2.PrefillAttachmentBEList
             Get
                 Return Me.PreFillAttachmentsField
             End Get
@@ -179,7 +179,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PreFillForms() As PrefillFormBEList
+        Public Property PreFillForms() As Altinn_GetPrefillDataBasicV2.PrefillFormBEList
             Get
                 Return Me.PreFillFormsField
             End Get
@@ -192,7 +192,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PreFillIdentityFields() As PreFillIdentityFieldBEList
+        Public Property PreFillIdentityFields() As Altinn_GetPrefillDataBasicV2.PreFillIdentityFieldBEList
             Get
                 Return Me.PreFillIdentityFieldsField
             End Get
@@ -205,7 +205,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PrefillNotifications() As NotificationBEList
+        Public Property PrefillNotifications() As Altinn_GetPrefillDataBasicV2.NotificationBEList
             Get
                 Return Me.PrefillNotificationsField
             End Get
@@ -341,7 +341,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         
         Private AttachmentNameField As String
         
-        Private AttachmentTypeField As AttachmentType
+        Private AttachmentTypeField As Altinn_GetPrefillDataBasicV2.AttachmentType
         
         Private FileNameField As String
         
@@ -393,7 +393,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute(IsRequired:=true)>  _
-        Public Property AttachmentType() As AttachmentType
+        Public Property AttachmentType() As Altinn_GetPrefillDataBasicV2.AttachmentType
             Get
                 Return Me.AttachmentTypeField
             End Get

@@ -57,7 +57,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         ''' Unlike the string members, a Nothing list is still written, as a nil element.
         ''' </summary>
         <System.Runtime.Serialization.DataMemberAttribute(Order:=9)>  _
-        Public PreFillList As PreFillRequestBEList
+        Public PreFillList As Altinn_GetPrefillDataBasicV2.PreFillRequestBEList
         
         ''' <summary>
         ''' Always written; a caller that never sets it sends False.
@@ -69,7 +69,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal ReporteeNumber As String, ByVal ExternalServiceCode As String, ByVal ExternalServiceEditionCode As Integer, ByVal PreFillList As PreFillRequestBEList, ByVal returnAllFormTasks As Boolean)
+        Public Sub New(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal ReporteeNumber As String, ByVal ExternalServiceCode As String, ByVal ExternalServiceEditionCode As Integer, ByVal PreFillList As Altinn_GetPrefillDataBasicV2.PreFillRequestBEList, ByVal returnAllFormTasks As Boolean)
             MyBase.New
             Me.systemUserName = systemUserName
             Me.systemPassword = systemPassword
@@ -99,18 +99,6 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal endpointConfigurationName As String)
-            MyBase.New(endpointConfigurationName)
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
         ''' <summary>
         ''' Binding and address come from code here, so no configuration entry is needed.
         ''' </summary>
@@ -119,7 +107,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Sub
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function Test(ByVal request As talmeLio.NORLAVAN_GetPrefillDataBasicV2.TestRequest) As talmeLio.NORLAVAN_GetPrefillDataBasicV2.TestResponse Implements talmeLio.NORLAVAN_GetPrefillDataBasicV2.IPreFillEUSExternalBasic.Test
+        Public Function Test(ByVal request As talmeLio.Altinn_GetPrefillDataBasicV2.TestRequest) As talmeLio.Altinn_GetPrefillDataBasicV2.TestResponse Implements talmeLio.NORLAVAN_GetPrefillDataBasicV2.IPreFillEUSExternalBasic.Test
             Return MyBase.Channel.Test(request)
         End Function
         
@@ -128,13 +116,13 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         ''' failure, so returning normally means the round trip completed.
         ''' </summary>
         Public Sub Test()
-            Dim inValue As talmeLio.NORLAVAN_GetPrefillDataBasicV2.TestRequest = New talmeLio.NORLAVAN_GetPrefillDataBasicV2.TestRequest()
+            Dim inValue As talmeLio.Altinn_GetPrefillDataBasicV2.TestRequest = New talmeLio.Altinn_GetPrefillDataBasicV2.TestRequest()
             ' The cast reaches the interface implementation above, which forwards to the channel.
-            Dim retVal As talmeLio.NORLAVAN_GetPrefillDataBasicV2.TestResponse = CType(Me,talmeLio.NORLAVAN_GetPrefillDataBasicV2.IPreFillEUSExternalBasic).Test(inValue)
+            Dim retVal As talmeLio.Altinn_GetPrefillDataBasicV2.TestResponse = CType(Me,talmeLio.NORLAVAN_GetPrefillDataBasicV2.IPreFillEUSExternalBasic).Test(inValue)
         End Sub
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function GetPrefillDataBasic(ByVal request As talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicRequest) As talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicResponse Implements talmeLio.NORLAVAN_GetPrefillDataBasicV2.IPreFillEUSExternalBasic.GetPrefillDataBasic
+        Public Function GetPrefillDataBasic(ByVal request As talmeLio.Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicRequest) As talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicResponse Implements talmeLio.NORLAVAN_GetPrefillDataBasicV2.IPreFillEUSExternalBasic.GetPrefillDataBasic
             Return MyBase.Channel.GetPrefillDataBasic(request)
         End Function
         
@@ -143,8 +131,8 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         ''' returnAllFormTasks, and it returns PrefillDataBE rather than PrefillDataBEv2.
         ''' </summary>
         Public Function GetPrefillDataBasic(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal ReporteeNumber As String, ByVal ExternalServiceCode As String, ByVal ExternalServiceEditionCode As Integer) As talmeLio.NORLAVAN_GetPrefillDataBasicV2.PrefillDataBE
-            Dim inValue As talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicRequest = New talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicRequest()
-            inValue.Body = New talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicRequestBody()
+            Dim inValue As talmeLio.Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicRequest = New talmeLio.Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicRequest()
+            inValue.Body = New talmeLio.Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicRequestBody()
             inValue.Body.systemUserName = systemUserName
             inValue.Body.systemPassword = systemPassword
             inValue.Body.userSSN = userSSN
@@ -170,7 +158,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         ''' Arguments passed as Nothing are dropped from the message, except PreFillList, which goes
         ''' out as nil.
         ''' </summary>
-        Public Function GetPrefillDataBasicV2(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal ReporteeNumber As String, ByVal ExternalServiceCode As String, ByVal ExternalServiceEditionCode As Integer, ByVal PreFillList As talmeLio.NORLAVAN_GetPrefillDataBasicV2.PreFillRequestBEList, ByVal returnAllFormTasks As Boolean) As talmeLio.NORLAVAN_GetPrefillDataBasicV2.PrefillDataBEv2
+        Public Function GetPrefillDataBasicV2(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal ReporteeNumber As String, ByVal ExternalServiceCode As String, ByVal ExternalServiceEditionCode As Integer, ByVal PreFillList As talmeLio.Altinn_GetPrefillDataBasicV2.PreFillRequestBEList, ByVal returnAllFormTasks As Boolean) As talmeLio.NORLAVAN_GetPrefillDataBasicV2.PrefillDataBEv2
             Dim inValue As talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicV2Request = New talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicV2Request()
             inValue.Body = New talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicV2RequestBody()
             inValue.Body.systemUserName = systemUserName
@@ -187,5 +175,72 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
             Dim retVal As talmeLio.NORLAVAN_GetPrefillDataBasicV2.GetPrefillDataBasicV2Response = CType(Me,talmeLio.NORLAVAN_GetPrefillDataBasicV2.IPreFillEUSExternalBasic).GetPrefillDataBasicV2(inValue)
             Return retVal.Body.GetPrefillDataBasicV2Result
         End Function
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ServiceModel.ServiceContractAttribute([Namespace]:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10", ConfigurationName:="NORLAVAN_GetPrefillDataBasicV2.IPreFillEUSExternalBasic")>  _
+    Public Interface IPreFillEUSExternalBasic
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/Test", ReplyAction:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/2009/10/IAltinnContractBase/TestAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
+        Function Test(ByVal request As Altinn_GetPrefillDataBasicV2.TestRequest) As Altinn_GetPrefillDataBasicV2.TestResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10/IPreFillEUSExternalBasic/GetPrefillDataBasic", ReplyAction:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10/IPreFillEUSExternalBasic/GetPrefillDataBasicResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10/IPreFillEUSExternalBasic/GetPrefillDataBasicAltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
+        Function GetPrefillDataBasic(ByVal request As Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicRequest) As GetPrefillDataBasicResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10/IPreFillEUSExternalBasic/GetPrefillDataBasicV2", ReplyAction:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10/IPreFillEUSExternalBasic/GetPrefillDataBasicV2Response"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(AltinnFault), Action:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10/IPreFillEUSExternalBasic/GetPrefillDataBasicV2AltinnFaultFault", Name:="AltinnFault", [Namespace]:="http://www.altinn.no/services/common/fault/2009/10")>  _
+        Function GetPrefillDataBasicV2(ByVal request As GetPrefillDataBasicV2Request) As GetPrefillDataBasicV2Response
+    End Interface
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class GetPrefillDataBasicResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetPrefillDataBasicResponse", [Namespace]:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10", Order:=0)>  _
+        Public Body As GetPrefillDataBasicResponseBody
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10")>  _
+    Partial Public Class GetPrefillDataBasicResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public GetPrefillDataBasicResult As PrefillDataBE
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class GetPrefillDataBasicV2Request
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetPrefillDataBasicV2", [Namespace]:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10", Order:=0)>  _
+        Public Body As GetPrefillDataBasicV2RequestBody
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Partial Public Class GetPrefillDataBasicV2Response
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetPrefillDataBasicV2Response", [Namespace]:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10", Order:=0)>  _
+        Public Body As GetPrefillDataBasicV2ResponseBody
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.altinn.no/services/ServiceEngine/PreFill/2010/10")>  _
+    Partial Public Class GetPrefillDataBasicV2ResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public GetPrefillDataBasicV2Result As PrefillDataBEv2
     End Class
 End Namespace

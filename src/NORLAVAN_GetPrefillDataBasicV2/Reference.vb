@@ -186,7 +186,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         ''' using it.
         ''' </summary>
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private PreFillFormTaskBEListField As PreFillFormTaskBEList
+        Private PreFillFormTaskBEListField As Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEList
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private StatusField As PrefillStatus
@@ -202,7 +202,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PreFillFormTaskBEList() As PreFillFormTaskBEList
+        Public Property PreFillFormTaskBEList() As Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEList
             Get
                 Return Me.PreFillFormTaskBEListField
             End Get
