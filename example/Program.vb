@@ -41,6 +41,9 @@ Module Program
         tt.PinCode = "1234"
         Console.WriteLine(tt(1001))
 
+        Console.WriteLine("== J5 fetch prefill data")
+        Console.WriteLine(GetPrefillBasic.ttGetPrefillBasic.ttGetPrefill())
+
         Console.WriteLine("== J6 zip and unzip")
         Dim work = Directory.CreateTempSubdirectory("talmeLio").FullName
         tt.ZipFil(Path.Combine(here, "zip-me"), Path.Combine(work, "pakke.zip"))

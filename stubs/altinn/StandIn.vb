@@ -22,6 +22,7 @@ Public Module StandIn
     Private Const InboundNs As String = "http://www.altinn.no/services/Intermediary/Shipment/IntermediaryInbound/2009/10"
     Private Const ReceiptNs As String = "http://www.altinn.no/services/Intermediary/Receipt/2009/10"
     Private Const CorrNs As String = "http://www.altinn.no/services/ServiceEngine/Correspondence/2009/10"
+    Private Const PrefillNs As String = "http://www.altinn.no/services/ServiceEngine/PreFill/2010/10"
 
     Private ReadOnly Shipments As New ConcurrentQueue(Of Altinn_IntermediaryInboundBasic.FormTaskShipmentBE)
     Private ReadOnly Receipts As New ConcurrentDictionary(Of Integer, Altinn_ReceiptExternalBasic.ReceiptExternal)
@@ -63,6 +64,8 @@ Public Module StandIn
                     reply = GetReceipt(op)
                 Case CorrNs & "/ICorrespondenceExternalBasic/GetCorrespondenceForEndUserSystemsBasicV2"
                     reply = GetCorrespondence(op)
+                Case PrefillNs & "/IPreFillEUSExternalBasic/GetPrefillDataBasicV2"
+                    reply = GetPrefill(op)
                 Case Else
                     reply = Envelope(Sub(w) Fault(w, "s:Client", "This stand-in does not serve " & op.LocalName, Nothing))
             End Select
@@ -122,6 +125,19 @@ Public Module StandIn
         Dim res As New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2ResponseBody With {
             .GetCorrespondenceForEndUserSystemsBasicV2Result = found}
         Return Envelope(Sub(w) Write(w, res, "GetCorrespondenceForEndUserSystemsBasicV2Response", CorrNs))
+    End Function
+
+    Private Function GetPrefill(op As XmlElement) As String
+        Dim req = Read(Of Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicV2RequestBody)(op)
+        Dim tasks As New Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
+        For Each kept In DataFiles(Of Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List)("PreFillFormTaskBEv2List")
+            tasks.AddRange(kept.Where(Function(t) t.Reportee = req.ReporteeNumber AndAlso t.ExternalServiceCode = req.ExternalServiceCode AndAlso
+                                                  t.ExternalServiceEditionCode = req.ExternalServiceEditionCode))
+        Next
+        Dim res As New Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicV2ResponseBody With {
+            .GetPrefillDataBasicV2Result = New Altinn_GetPrefillDataBasicV2.PrefillDataBEv2 With {
+                .PrefillDataFound = tasks.Count > 0, .PreFillFormTaskBEList = If(tasks.Count > 0, tasks, Nothing)}}
+        Return Envelope(Sub(w) Write(w, res, "GetPrefillDataBasicV2Response", PrefillNs))
     End Function
 
     ''' <summary>Every object of type T in the data folder's XML files whose root element is rootName.</summary>
