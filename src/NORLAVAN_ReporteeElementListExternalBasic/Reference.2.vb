@@ -32,10 +32,10 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
         Private CreatedDateTimeField As Date
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private DestinationTypeField As UserTypeRestriction
+        Private DestinationTypeField As Altinn_CorrespondenceExternalBasic.UserTypeRestriction
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private IconFileNameField As AttachmentType
+        Private IconFileNameField As Altinn_CorrespondenceExternalBasic.AttachmentType
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private IsAddedAfterFormFillinField As Boolean
@@ -116,7 +116,7 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property DestinationType() As UserTypeRestriction
+        Public Property DestinationType() As Altinn_CorrespondenceExternalBasic.UserTypeRestriction
             Get
                 Return Me.DestinationTypeField
             End Get
@@ -129,7 +129,7 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property IconFileName() As AttachmentType
+        Public Property IconFileName() As Altinn_CorrespondenceExternalBasic.AttachmentType
             Get
                 Return Me.IconFileNameField
             End Get

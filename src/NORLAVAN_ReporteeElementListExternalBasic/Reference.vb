@@ -64,7 +64,7 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
         Private ArchiveReferenceField As String
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private CorrespondenceStatusField As CorrespondenceStatusType
+        Private CorrespondenceStatusField As Altinn_CorrespondenceExternalBasic.CorrespondenceStatusType
         
         ''' <summary>
         ''' Nullable, so an absent due date stays Nothing rather than reading as the default Date
@@ -326,7 +326,7 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property CorrespondenceStatus() As CorrespondenceStatusType
+        Public Property CorrespondenceStatus() As Altinn_CorrespondenceExternalBasic.CorrespondenceStatusType
             Get
                 Return Me.CorrespondenceStatusField
             End Get
@@ -621,7 +621,7 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private IconFileNameField As AttachmentType
+        Private IconFileNameField As Altinn_CorrespondenceExternalBasic.AttachmentType
         
         ''' <summary>
         ''' A plain Integer, so a missing item id reads as 0.
@@ -653,7 +653,7 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property IconFileName() As AttachmentType
+        Public Property IconFileName() As Altinn_CorrespondenceExternalBasic.AttachmentType
             Get
                 Return Me.IconFileNameField
             End Get
