@@ -451,7 +451,7 @@ Public Class ttInterface
     Protected Friend Shared Function ttAltinnUrl(ByVal path As String) As String
         Dim host As String = Environment.GetEnvironmentVariable("ALTINN_URL")
         If host = "" Then host = "https://www.altinn.no"
-        Return host.TrimEnd("/"c) & path
+        Return host & path
     End Function
 
     ''' <summary>

@@ -4,7 +4,7 @@ Imports Xunit
 Public Class AuthenticateTests
     Private ReadOnly tt As New ttInterface()
 
-    Public Sub New(fixture As AltinnFixture)
+    Public Sub New()
         tt.UserID = "01017012345"
         tt.Passord = "hemmelig"
         tt.SystemID = "talmeLioTest"

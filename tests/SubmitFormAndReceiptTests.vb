@@ -6,7 +6,7 @@ Imports Xunit
 Public Class SubmitFormAndReceiptTests
     Private ReadOnly tt As New ttInterface()
 
-    Public Sub New(fixture As AltinnFixture)
+    Public Sub New()
         Dim form = Path.GetTempFileName()
         File.WriteAllText(form, "<Skjema><orgnr>910000000</orgnr></Skjema>")
         tt.XMLfile = form

@@ -124,7 +124,7 @@ Namespace Altinn_CorrespondenceExternalBasic
         ''' zero member.
         ''' </summary>
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private TransportIdField As System.Nullable(Of TransportType)
+        Private TransportIdField As System.Nullable(Of Altinn_GetPrefillDataBasicV2.TransportType)
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
         Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
@@ -166,7 +166,7 @@ Namespace Altinn_CorrespondenceExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property TransportId() As System.Nullable(Of TransportType)
+        Public Property TransportId() As System.Nullable(Of Altinn_GetPrefillDataBasicV2.TransportType)
             Get
                 Return Me.TransportIdField
             End Get

@@ -131,29 +131,6 @@ Namespace Altinn_CorrespondenceExternalBasic
         image_bmp = 22
     End Enum
 
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"), _
-     System.Runtime.Serialization.DataContractAttribute(Name:="TransportType", [Namespace]:="http://schemas.altinn.no/serviceengine/formsengine/2009/10")> _
-    Public Enum TransportType As Integer
-
-        <System.Runtime.Serialization.EnumMemberAttribute()> _
-        SMS = 0
-
-        <System.Runtime.Serialization.EnumMemberAttribute()> _
-        Email = 1
-
-        <System.Runtime.Serialization.EnumMemberAttribute()> _
-        IM = 2
-
-        <System.Runtime.Serialization.EnumMemberAttribute()> _
-        Both = 3
-
-        <System.Runtime.Serialization.EnumMemberAttribute()> _
-        SMSPreferred = 4
-
-        <System.Runtime.Serialization.EnumMemberAttribute()> _
-        EmailPreferred = 5
-    End Enum
-
     ''' <summary>
     ''' First-generation status; its schema was not found, so the members repeat CorrespondenceStatusTypeV2.
     ''' </summary>

@@ -505,7 +505,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         Private SentDateTimeField As System.Nullable(Of Date)
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private TransportIdField As System.Nullable(Of Altinn_CorrespondenceExternalBasic.TransportType)
+        Private TransportIdField As System.Nullable(Of Altinn_GetPrefillDataBasicV2.TransportType)
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
         Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
@@ -550,7 +550,7 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property TransportId() As System.Nullable(Of Altinn_CorrespondenceExternalBasic.TransportType)
+        Public Property TransportId() As System.Nullable(Of Altinn_GetPrefillDataBasicV2.TransportType)
             Get
                 Return Me.TransportIdField
             End Get
