@@ -129,6 +129,9 @@ Namespace Altinn_CorrespondenceExternalBasic
 
         <System.Runtime.Serialization.EnumMemberAttribute()> _
         image_bmp = 22
+
+        <System.Runtime.Serialization.EnumMemberAttribute()> _
+        formtask_pdf = 23
     End Enum
 
     ''' <summary>

@@ -552,7 +552,7 @@ Namespace Altinn_GetPrefillDataBasicV2
         
         Private AttachmentNameField As String
         
-        Private AttachmentTypeField As AttachmentType
+        Private AttachmentTypeField As Altinn_CorrespondenceExternalBasic.AttachmentType
         
         Private FileNameField As String
         
@@ -606,7 +606,7 @@ Namespace Altinn_GetPrefillDataBasicV2
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute(IsRequired:=true)>  _
-        Public Property AttachmentType() As AttachmentType
+        Public Property AttachmentType() As Altinn_CorrespondenceExternalBasic.AttachmentType
             Get
                 Return Me.AttachmentTypeField
             End Get
@@ -701,82 +701,5 @@ Namespace Altinn_GetPrefillDataBasicV2
     Public Class PrefillAttachmentBEList
         Inherits System.Collections.Generic.List(Of PrefillFormTaskAttachment)
     End Class
-    
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="AttachmentType", [Namespace]:="http://schemas.altinn.no/services/serviceEntity/2009/10")>  _
-    Public Enum AttachmentType As Integer
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_None = 0
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_pdf = 1
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_msword = 2
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_vnd_ms_excel = 3
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_vnd_oasis_opendocument_text = 4
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_vnd_oasis_opendocument_presentation = 5
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_vnd_oasis_opendocument_spreadsheet = 6
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_rtf = 7
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_vnd_ms_powerpoint = 8
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_postscript = 9
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        application_zip = 10
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        text_plain = 11
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        text_html = 12
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        text_xml = 13
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        text_rtf = 14
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        text_richtext = 15
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        binary_octet_stream = 16
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        not_Applicable = 17
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        MTOM = 18
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        BASE64 = 19
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        image_jpeg = 20
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        image_gif = 21
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        image_bmp = 22
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        formtask_pdf = 23
-    End Enum
     
 End Namespace

@@ -341,7 +341,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         
         Private AttachmentNameField As String
         
-        Private AttachmentTypeField As Altinn_GetPrefillDataBasicV2.AttachmentType
+        Private AttachmentTypeField As Altinn_CorrespondenceExternalBasic.AttachmentType
         
         Private FileNameField As String
         
@@ -393,7 +393,7 @@ Namespace NORLAVAN_GetPrefillDataBasicV2
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute(IsRequired:=true)>  _
-        Public Property AttachmentType() As Altinn_GetPrefillDataBasicV2.AttachmentType
+        Public Property AttachmentType() As Altinn_CorrespondenceExternalBasic.AttachmentType
             Get
                 Return Me.AttachmentTypeField
             End Get
