@@ -52,7 +52,7 @@ Public Class ttInterface
     ''' <summary>
     ''' Variable for ServiceEdition
     ''' </summary>
-    Protected Friend Shared _ttServiceEdition As String = ""
+    Protected Friend Shared _ttServiceEdition As String = "0"
     ''' <summary>
     ''' Variable for checking login-status
     ''' </summary>

@@ -11,7 +11,6 @@ Public Class PrefillTests
 
     Public Sub New(fixture As AltinnFixture)
         Me.fixture = fixture
-        ' ttGetPrefill copies these once, at its first use: every test sets the same values.
         Dim tt As New ttInterface() With {.SystemName = "talmeLioTest", .SystemPW = "systempassord", .UserID = "01017012345",
             .Passord = "hemmelig", .PinCode = "1234", .AuthMethod = "AltinnPin", .OrganisasjonsNr = "910000001",
             .ServiceCode = "2000", .ServiceEdition = 3}
@@ -33,6 +32,10 @@ Public Class PrefillTests
             Dim forms = XElement.Parse(ttGetPrefillBasic.ttGetPrefill()).Descendants("FormDataXML").Select(Function(f) f.Value)
 
             Assert.Equal({"<Skjema><navn>Kari</navn></Skjema>"}, forms)
+
+            Dim tt As New ttInterface() With {.OrganisasjonsNr = "999999999"}
+            forms = XElement.Parse(ttGetPrefillBasic.ttGetPrefill()).Descendants("FormDataXML").Select(Function(f) f.Value)
+            Assert.Equal({"<Skjema><navn>Ola</navn></Skjema>"}, forms)
         Finally
             IO.File.Delete(file)
         End Try

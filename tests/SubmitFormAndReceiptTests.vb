@@ -27,6 +27,9 @@ Public Class SubmitFormAndReceiptTests
 
         Assert.Equal("OK", receipt.Element("ReceiptStatusCode").Value)
         Assert.Contains("reportee 910000000: service 4936 edition 2, 1 form(s), attachments: none", receipt.Element("ReceiptText").Value)
+
+        tt.OrganisasjonsNr = "910000001"
+        Assert.Contains("reportee 910000001:", XElement.Parse(tt.SubmitFormBasic).Element("ReceiptText").Value)
     End Sub
 
     <Fact>

@@ -51,8 +51,10 @@ Namespace GetCorrespondenceList
                 Dim actualParameters As New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2RequestBody(_ttSystemID, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, corrID, _ttLanguageID)
                 Dim actualBasicRequest As New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2Request(actualParameters)
 
-                Dim wcfClient As New Altinn_CorrespondenceExternalBasic.CorrespondenceExternalBasicClient(webBinding, endpt)
-                Dim corrlist = wcfClient.GetCorrespondenceForEndUserSystemsBasicV2(actualBasicRequest).Body.GetCorrespondenceForEndUserSystemsBasicV2Result
+                Dim corrlist As Altinn_CorrespondenceExternalBasic.CorrespondenceForEndUserSystemV2
+                Using wcfClient As New Altinn_CorrespondenceExternalBasic.CorrespondenceExternalBasicClient(webBinding, endpt)
+                    corrlist = wcfClient.GetCorrespondenceForEndUserSystemsBasicV2(actualBasicRequest).Body.GetCorrespondenceForEndUserSystemsBasicV2Result
+                End Using
                 Dim serializer As Serialization.XmlSerializer
                 Dim ns As IO.StringWriter
                 Dim corrXml As String

@@ -8,8 +8,8 @@ Namespace GetPrefillBasic
     Public Class ttGetPrefillBasic
 
         ''' <summary>
-        ''' ttGetPrefill never re-copies any of these. Every call uses the values ttInterface held
-        ''' when these fields were first initialized.
+        ''' These are re-copied on every call, so the latest credentials, organisation and service
+        ''' from ttInterface are used.
         ''' </summary>
         Protected Friend Shared _ttSystemID As String = ttInterface._ttSystemID
         Protected Friend Shared _SystemName As String = ttInterface._SystemName
@@ -39,6 +39,16 @@ Namespace GetPrefillBasic
             Dim binding As System.ServiceModel.Channels.Binding = webBinding
 
             Try
+                _SystemName = ttInterface._SystemName
+                _SystemPW = ttInterface._SystemPW
+                _ttUserID = ttInterface._ttUserID
+                _ttPassWD = ttInterface._ttPassWD
+                _ttPinCode = ttInterface._ttPinCode
+                _ttAuthMethod = ttInterface._ttAuthMethod
+                _ttOrganisasjonsNr = ttInterface._ttOrganisasjonsNr
+                _ttServiceCode = ttInterface._ttServiceCode
+                _ttSeerviceEdition = ttInterface._ttServiceEdition
+
                 Dim wcfClientCorr As New Altinn_GetPrefillDataBasicV2.PreFillEUSExternalBasicClient(binding, endpt)
 
                 Dim preFillRequestBEList As New Altinn_GetPrefillDataBasicV2.PreFillRequestBEList
@@ -46,7 +56,9 @@ Namespace GetPrefillBasic
                 Dim prefillAllDataV2 As Boolean = True
 
                 'Bruker GetPrefillDataBasicV2 for å returnere checkboxfields
-                prefillData = wcfClientCorr.GetPrefillDataBasicV2(_SystemName, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, _ttOrganisasjonsNr, _ttServiceCode, _ttSeerviceEdition, preFillRequestBEList, prefillAllDataV2)
+                Using wcfClientCorr
+                    prefillData = wcfClientCorr.GetPrefillDataBasicV2(_SystemName, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, _ttOrganisasjonsNr, _ttServiceCode, _ttSeerviceEdition, preFillRequestBEList, prefillAllDataV2)
+                End Using
 
                 Dim prefillformtaskbe As New Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
 

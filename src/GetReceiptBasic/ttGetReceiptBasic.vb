@@ -37,8 +37,9 @@ Namespace GetReceiptBasic
                 Dim receiptBE As Altinn_ReceiptExternalBasic.ReceiptExternal = Nothing
 
                 REM lager og fyller en ReceiptExternal-client
-                Dim wsClient As New Altinn_ReceiptExternalBasic.ReceiptExternalBasicClient(webBinding, endpt)
-                receiptBE = wsClient.GetReceiptBasic(_SystemName, _SystemPW, ReceiptSearchBE)
+                Using wsClient As New Altinn_ReceiptExternalBasic.ReceiptExternalBasicClient(webBinding, endpt)
+                    receiptBE = wsClient.GetReceiptBasic(_SystemName, _SystemPW, ReceiptSearchBE)
+                End Using
 
                 REM konverterer BE til XML
                 Dim strXMLOut As String = ""

@@ -56,8 +56,11 @@ Namespace SubmitFormTaskBasic
             REM Setter opp variable for meldingsutvekslingen
             webBinding.Security.Mode = BasicHttpSecurityMode.Transport
 
-            ' These are re-copied on every call, so form settings changed between submissions take
-            ' effect.
+            ' These are re-copied on every call, so form settings, reportee and system credentials
+            ' changed between submissions take effect.
+            _ttOrganisasjonsNr = ttInterface._ttOrganisasjonsNr
+            _ttSystemID = ttInterface._ttSystemID
+            _SystemPW = ttInterface._SystemPW
             _ttXMLfile = ttInterface._ttXMLfile
             _ttServiceCode = ttInterface._ttServiceCode
             _ttServiceEdition = ttInterface._ttServiceEdition
