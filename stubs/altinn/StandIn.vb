@@ -67,10 +67,10 @@ Public Module StandIn
                 Case PrefillNs & "/IPreFillEUSExternalBasic/GetPrefillDataBasicV2"
                     reply = GetPrefill(op)
                 Case Else
-                    reply = Envelope(Sub(w) Fault(w, "s:Client", "This stand-in does not serve " & op.LocalName, Nothing))
+                    reply = Envelope(Sub(w) Fault(w, "This stand-in does not serve " & op.LocalName, Nothing))
             End Select
         Catch ex As AltinnFaultException
-            reply = Envelope(Sub(w) Fault(w, "s:Client", ex.Message, New Altinn_SystemAuthentication.AltinnFault With {.AltinnErrorMessage = ex.Message}))
+            reply = Envelope(Sub(w) Fault(w, ex.Message, New Altinn_SystemAuthentication.AltinnFault With {.AltinnErrorMessage = ex.Message}))
         End Try
         ctx.Response.StatusCode = If(reply.Contains("<s:Fault>"), 500, 200)
         ctx.Response.ContentType = "text/xml; charset=utf-8"
@@ -170,9 +170,9 @@ Public Module StandIn
         serializer.WriteObject(w, value)
     End Sub
 
-    Private Sub Fault(w As XmlWriter, code As String, message As String, detail As Object)
+    Private Sub Fault(w As XmlWriter, message As String, detail As Object)
         w.WriteStartElement("s", "Fault", SoapNs)
-        w.WriteElementString("faultcode", code)
+        w.WriteElementString("faultcode", "s:Client")
         w.WriteElementString("faultstring", message)
         If detail IsNot Nothing Then
             w.WriteStartElement("detail")
