@@ -164,16 +164,15 @@ Public Class ttInterface
             ' The buffer is sized to the whole file, since VB array bounds are upper indexes.
             ' An empty file gives a zero-length array and an empty Base64 string.
             Dim a As Byte() = New Byte(CInt(fs.Length) - 1) {}
-            Dim b As Int64
 
-            b = fs.Read(a, 0, fs.Length)
+            fs.Read(a, 0, fs.Length)
             fs.Close()
 
             Try
                 Dim d As String = Convert.ToBase64String(a, 0, a.Length)
                 ' Stores the Base64 text of the file as UTF-8 bytes, not the raw bytes. For
                 ' example, a 3-byte file becomes 4 Base64 characters and so 4 stored bytes.
-                talmeLio.ttInterface._ttAttachementData = System.Text.Encoding.UTF8.GetBytes(d)
+                _ttAttachementData = System.Text.Encoding.UTF8.GetBytes(d)
             Catch e As ArgumentNullException
                 Console.WriteLine("Binary data array is null")
             End Try

@@ -53,14 +53,10 @@ Public Class talmeLio
                 Dim myWriter As StringWriter = New StringWriter()
                 mySerializer.Serialize(myWriter, res)
                 Dim strTemp As String = myWriter.ToString()
-                Dim _ttStatus As String = GetValue(strTemp, "<Status>")
-                Dim _ttMessage As String = GetValue(strTemp, "<Message>")
-                Dim _ttValidFrom As String = GetValue(strTemp, "<ValidFrom>")
-                Dim _ttValidTo As String = GetValue(strTemp, "<ValidTo>")
-                mess = _ttMessage
-                valFrom = _ttValidFrom
-                valTo = _ttValidTo
-                MyReturn = _ttStatus
+                MyReturn = GetValue(strTemp, "<Status>")
+                mess = GetValue(strTemp, "<Message>")
+                valFrom = GetValue(strTemp, "<ValidFrom>")
+                valTo = GetValue(strTemp, "<ValidTo>")
                 Return MyReturn
             Else
                 ' On this path, and when an exception is caught, mess, valFrom and valTo keep the

@@ -51,25 +51,23 @@ Namespace GetCorrespondenceList
                 Dim actualParameters As New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2RequestBody(_ttSystemID, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, corrID, _ttLanguageID)
                 Dim actualBasicRequest As New Altinn_CorrespondenceExternalBasic.GetCorrespondenceForEndUserSystemsBasicV2Request(actualParameters)
 
-                Dim corrlist As Altinn_CorrespondenceExternalBasic.CorrespondenceForEndUserSystemV2
+                Dim corrForEndUser As Altinn_CorrespondenceExternalBasic.CorrespondenceForEndUserSystemV2
                 Using wcfClient As New Altinn_CorrespondenceExternalBasic.CorrespondenceExternalBasicClient(webBinding, endpt)
-                    corrlist = wcfClient.GetCorrespondenceForEndUserSystemsBasicV2(actualBasicRequest).Body.GetCorrespondenceForEndUserSystemsBasicV2Result
+                    corrForEndUser = wcfClient.GetCorrespondenceForEndUserSystemsBasicV2(actualBasicRequest).Body.GetCorrespondenceForEndUserSystemsBasicV2Result
                 End Using
                 Dim serializer As Serialization.XmlSerializer
                 Dim ns As IO.StringWriter
-                Dim corrXml As String
 
 
-                Dim ccrp = corrlist?.Correspondence
-                If Not ccrp Is Nothing Then
+                Dim corr = corrForEndUser?.Correspondence
+                If Not corr Is Nothing Then
 
 
-                    serializer = New Serialization.XmlSerializer(ccrp.GetType)
+                    serializer = New Serialization.XmlSerializer(corr.GetType)
                     ns = New IO.StringWriter
 
-                    serializer.Serialize(ns, ccrp)
-                    corrXml = ns.ToString
-                    Return corrXml
+                    serializer.Serialize(ns, corr)
+                    Return ns.ToString
                 Else
                     Return "Empty (GetCorrespondence)"
                 End If

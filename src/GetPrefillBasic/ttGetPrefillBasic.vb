@@ -23,7 +23,7 @@ Namespace GetPrefillBasic
         Protected Friend Shared _ttOrganisasjonsNr As String = ttInterface._ttOrganisasjonsNr
 
         Protected Friend Shared _ttServiceCode As String = ttInterface._ttServiceCode
-        Protected Friend Shared _ttSeerviceEdition As Integer = ttInterface._ttServiceEdition
+        Protected Friend Shared _ttServiceEdition As Integer = ttInterface._ttServiceEdition
 
 
         ''' <summary>
@@ -36,7 +36,6 @@ Namespace GetPrefillBasic
             Dim endpt As New EndpointAddress(ttInterface.ttAltinnUrl("/ServiceEngineExternal/PrefillEUSexternalBasic.svc"))
             Dim webBinding As New BasicHttpBinding
             webBinding.Security.Mode = BasicHttpSecurityMode.Transport
-            Dim binding As System.ServiceModel.Channels.Binding = webBinding
 
             Try
                 _SystemName = ttInterface._SystemName
@@ -47,17 +46,17 @@ Namespace GetPrefillBasic
                 _ttAuthMethod = ttInterface._ttAuthMethod
                 _ttOrganisasjonsNr = ttInterface._ttOrganisasjonsNr
                 _ttServiceCode = ttInterface._ttServiceCode
-                _ttSeerviceEdition = ttInterface._ttServiceEdition
+                _ttServiceEdition = ttInterface._ttServiceEdition
 
-                Dim wcfClientCorr As New Altinn_GetPrefillDataBasicV2.PreFillEUSExternalBasicClient(binding, endpt)
+                Dim wcfClient As New Altinn_GetPrefillDataBasicV2.PreFillEUSExternalBasicClient(webBinding, endpt)
 
                 Dim preFillRequestBEList As New Altinn_GetPrefillDataBasicV2.PreFillRequestBEList
                 Dim prefillData As New Altinn_GetPrefillDataBasicV2.PrefillDataBEv2
                 Dim prefillAllDataV2 As Boolean = True
 
                 'Bruker GetPrefillDataBasicV2 for å returnere checkboxfields
-                Using wcfClientCorr
-                    prefillData = wcfClientCorr.GetPrefillDataBasicV2(_SystemName, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, _ttOrganisasjonsNr, _ttServiceCode, _ttSeerviceEdition, preFillRequestBEList, prefillAllDataV2)
+                Using wcfClient
+                    prefillData = wcfClient.GetPrefillDataBasicV2(_SystemName, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, _ttOrganisasjonsNr, _ttServiceCode, _ttServiceEdition, preFillRequestBEList, prefillAllDataV2)
                 End Using
 
                 Dim prefillformtaskbe As New Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
@@ -77,7 +76,6 @@ Namespace GetPrefillBasic
                 If Not prefillformtaskbe Is Nothing Then
 
 
-                    Dim xml As String
                     Dim serializer As XmlSerializer
                     Dim ns As StringWriter
 
@@ -87,8 +85,7 @@ Namespace GetPrefillBasic
                     ' Writing to a StringWriter makes the XML declaration say utf-16.
                     serializer.Serialize(ns, prefillformtaskbe)
 
-                    xml = ns.ToString
-                    Return xml
+                    Return ns.ToString
                 Else
                     Return "Empty"
                 End If

@@ -29,7 +29,7 @@ Namespace GetReceiptBasic
                 REM ReceipID (ELS ID) i et ReceiptSearchExternal-objekk
                 _SystemName = ttInterface._SystemName
                 _SystemPW = ttInterface._SystemPW
-                Dim ReceiptSearchBE As New talmeLio.Altinn_ReceiptExternalBasic.ReceiptSearchExternal
+                Dim ReceiptSearchBE As New Altinn_ReceiptExternalBasic.ReceiptSearchExternal
                 ' The ID is passed on unchanged, with no check for zero or negative values.
                 ReceiptSearchBE.ReceiptId = rID
 
@@ -47,7 +47,6 @@ Namespace GetReceiptBasic
                 If Not receiptBE Is Nothing Then
                     If Not receiptBE.ReceiptText Is Nothing Then
 
-                        Dim xml As String
                         Dim serializer As Serialization.XmlSerializer
                         Dim ns As IO.StringWriter
 
@@ -56,8 +55,7 @@ Namespace GetReceiptBasic
                         ' Writing to a StringWriter makes the XML declaration say utf-16.
                         serializer.Serialize(ns, receiptBE)
 
-                        xml = ns.ToString
-                        strXMLOut = xml
+                        strXMLOut = ns.ToString
 
                         REM vi lar den returnere xml-string vi
 

@@ -17,7 +17,7 @@ Namespace SubmitFormTaskBasic
         ''' <summary>
         ''' Variable for Password
         ''' </summary>
-        Protected Friend Shared _ttPassWD As String = talmeLio.ttInterface._ttPassWD
+        Protected Friend Shared _ttPassWD As String = ttInterface._ttPassWD
         ''' <summary>
         ''' Variable for SystemId
         ''' </summary>
@@ -48,7 +48,6 @@ Namespace SubmitFormTaskBasic
             Dim xmlDOC As XmlDocument
 
             Dim XMLData As String = ""
-            Dim ent64 As String = ""
 
             Dim endpt As New EndpointAddress(ttInterface.ttAltinnUrl("/IntermediaryExternal/IntermediaryInboundBasic.svc"))
             Dim webBinding As New BasicHttpBinding
@@ -105,7 +104,7 @@ Namespace SubmitFormTaskBasic
                 attach.FileName = _ttAttachementFile
                 attach.AttachementData = _ttAttachementData
                 attach.AttachmentTypeName = _ttAttachementType
-                attach.EndUserSystemReference = "EUS" & "_" & Guid.NewGuid.ToString()
+                attach.EndUserSystemReference = "EUS_" & Guid.NewGuid.ToString()
                 attach.ParentReference = ttForm.EndUserSystemReference
             End If
 
@@ -115,7 +114,7 @@ Namespace SubmitFormTaskBasic
                 REM setter opp objektet for meldingsutvehslingen
                 Dim FTS As New Altinn_IntermediaryInboundBasic.FormTaskShipmentBE
                 FTS.Reportee = _ttOrganisasjonsNr
-                FTS.ExternalShipmentReference = "ESR" & "_" & Guid.NewGuid.ToString()
+                FTS.ExternalShipmentReference = "ESR_" & Guid.NewGuid.ToString()
                 FTS.FormTasks = FT
 
 
@@ -139,7 +138,6 @@ Namespace SubmitFormTaskBasic
                     ' without text gives an empty string.
                     If Not receiptBE.ReceiptText Is Nothing Then
 
-                        Dim xml As String
                         Dim serializer As Serialization.XmlSerializer
                         Dim ns As IO.StringWriter
 
@@ -148,8 +146,7 @@ Namespace SubmitFormTaskBasic
                         ' Writing to a StringWriter makes the XML declaration say utf-16.
                         serializer.Serialize(ns, receiptBE)
 
-                        xml = ns.ToString
-                        XMLData = xml
+                        XMLData = ns.ToString
 
                     End If
 
