@@ -8,7 +8,7 @@ Module Program
         Dim tt As New ttInterface()
         Dim here = AppContext.BaseDirectory
 
-        Console.WriteLine("== J1 authenticate")
+        Console.WriteLine("== authenticate")
         tt.UserID = "01017012345"
         tt.Passord = "hemmelig"
         tt.SystemID = "talmeLioExample"
@@ -17,7 +17,7 @@ Module Program
         Console.WriteLine("Message: " & tt.GetMessage)
         Console.WriteLine("Valid: " & tt.ValidFrom & " - " & tt.ValidTo)
 
-        Console.WriteLine("== J2 submit a form with an attachment")
+        Console.WriteLine("== submit a form with an attachment")
         tt.XMLfile = Path.Combine(here, "skjema.xml")
         tt.OrganisasjonsNr = "910000000"
         tt.ServiceCode = "4936"
@@ -33,18 +33,18 @@ Module Program
         Dim receipt = tt.SubmitFormBasic
         Console.WriteLine(receipt)
 
-        Console.WriteLine("== J3 fetch that receipt again")
+        Console.WriteLine("== fetch that receipt again")
         Dim id = CInt(Xml.Linq.XElement.Parse(receipt).Element("ReceiptId").Value)
         Console.WriteLine(tt.GetReceipt(id))
 
-        Console.WriteLine("== J4 fetch correspondence 1001")
+        Console.WriteLine("== fetch correspondence 1001")
         tt.PinCode = "1234"
         Console.WriteLine(tt(1001))
 
-        Console.WriteLine("== J5 fetch prefill data")
+        Console.WriteLine("== fetch prefill data")
         Console.WriteLine(GetPrefillBasic.ttGetPrefillBasic.ttGetPrefill())
 
-        Console.WriteLine("== J6 zip and unzip")
+        Console.WriteLine("== zip and unzip")
         Dim work = Directory.CreateTempSubdirectory("talmeLio").FullName
         tt.ZipFil(Path.Combine(here, "zip-me"), Path.Combine(work, "pakke.zip"))
         tt.UnzipFil(Path.Combine(work, "pakke.zip"), Path.Combine(work, "ut"))
@@ -52,7 +52,7 @@ Module Program
             Console.WriteLine(Path.GetFileName(file) & ": " & IO.File.ReadAllText(file))
         Next
 
-        Console.WriteLine("== J7 Base64")
+        Console.WriteLine("== Base64")
         Dim b64 = tt.StringToBase64("Blåbærsyltetøy")
         Console.WriteLine(b64 & " -> " & tt.Base64ToString(b64))
         Console.WriteLine(tt.BytesToBase64(New Byte() {1, 2, 3}))

@@ -808,7 +808,7 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.Runtime.Serialization.CollectionDataContractAttribute(Name:="ReporteeElementBEV2Lis", [Namespace]:="http://www.altinn.no/services/ServiceEngine/ReporteeElementList/2010/10", ItemName:="ReporteeElementBEV2"),  _
      System.SerializableAttribute()>  _
-    Public Class ReporteeElementBEV2Lis
+    Public Class ReporteeElementBEV2List
         Inherits System.Collections.Generic.List(Of ReporteeElementBEV2)
     End Class
     

@@ -510,7 +510,7 @@ Namespace NORLAVAN_ReporteeElementListExternalBasic
     Partial Public Class GetReporteeElementListBasicV2ResponseBody
         
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
-        Public GetReporteeElementListBasicV2Result As ReporteeElementBEV2Lis
+        Public GetReporteeElementListBasicV2Result As ReporteeElementBEV2List
     End Class
     
 End Namespace

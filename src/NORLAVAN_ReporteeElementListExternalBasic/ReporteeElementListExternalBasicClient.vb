@@ -107,7 +107,7 @@ Public Class ReporteeElementListExternalBasicClient
     ''' <summary>
     ''' Same wrapping as the form set V2 call, with searchBE carried in the body.
     ''' </summary>
-    Public Function GetReporteeElementListBasicV2(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal searchBE As ExternalSearchBEV2, ByVal languageID As Integer) As ReporteeElementBEV2Lis
+    Public Function GetReporteeElementListBasicV2(ByVal systemUserName As String, ByVal systemPassword As String, ByVal userSSN As String, ByVal userPassword As String, ByVal userPinCode As String, ByVal authMethod As String, ByVal searchBE As ExternalSearchBEV2, ByVal languageID As Integer) As ReporteeElementBEV2List
         Dim inValue As talmeLio.NORLAVAN_ReporteeElementListExternalBasic.GetReporteeElementListBasicV2Request = New talmeLio.NORLAVAN_ReporteeElementListExternalBasic.GetReporteeElementListBasicV2Request()
         inValue.Body = New talmeLio.NORLAVAN_ReporteeElementListExternalBasic.GetReporteeElementListBasicV2RequestBody()
         inValue.Body.systemUserName = systemUserName
