@@ -1,4 +1,4 @@
-' Runs each job of talmeLio once against Altinn, or the Altinn stand-in that ALTINN_URL names
+' Calls each operation of talmeLio once against Altinn, or the Altinn stand-in that ALTINN_URL names
 ' (see README), and prints what comes back.
 Imports System.IO
 Imports talmeLio

@@ -27,7 +27,7 @@ Public Class ttInterface
     ''' <summary>
     ''' Used as the reply language whenever LanguageID is never set.
     ''' </summary>
-    Protected Friend Shared _ttLanguageID As Integer = 1044
+    Protected Friend Shared _ttLanguageID As Integer = Altinn_CorrespondenceExternalBasic.LanguageType.NorwegianNO
     Protected Friend Shared _ReturnMessage As String = ""
     ''' <summary>
     ''' Also the fallback that the AuthMethod setter uses for any value it does not accept.
@@ -163,16 +163,15 @@ Public Class ttInterface
 
             ' The buffer is sized to the whole file, since VB array bounds are upper indexes.
             ' An empty file gives a zero-length array and an empty Base64 string.
-            Dim a As Byte() = New Byte(CInt(fs.Length) - 1) {}
+            Dim fileBytes As Byte() = New Byte(CInt(fs.Length) - 1) {}
 
-            fs.Read(a, 0, fs.Length)
+            fs.Read(fileBytes, 0, fs.Length)
             fs.Close()
 
             Try
-                Dim d As String = Convert.ToBase64String(a, 0, a.Length)
                 ' Stores the Base64 text of the file as UTF-8 bytes, not the raw bytes. For
                 ' example, a 3-byte file becomes 4 Base64 characters and so 4 stored bytes.
-                _ttAttachementData = System.Text.Encoding.UTF8.GetBytes(d)
+                _ttAttachementData = System.Text.Encoding.UTF8.GetBytes(Convert.ToBase64String(fileBytes, 0, fileBytes.Length))
             Catch e As ArgumentNullException
                 Console.WriteLine("Binary data array is null")
             End Try
@@ -412,11 +411,9 @@ Public Class ttInterface
     ''' <returns></returns>
     Public Function Base64ToString(ByVal inn64 As String) As String
 
-        Dim outn64 As Byte()
         ' Input with a bad length or characters outside Base64 throws FormatException. For
         ' example, "SGk=" gives "Hi".
-        outn64 = System.Convert.FromBase64String(inn64)
-        Return System.Text.Encoding.UTF8.GetChars(outn64)
+        Return System.Text.Encoding.UTF8.GetChars(System.Convert.FromBase64String(inn64))
 
     End Function
     ''' <summary>

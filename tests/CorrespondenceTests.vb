@@ -17,7 +17,7 @@ Public Class CorrespondenceTests
         tt.Passord = "hemmelig"
         tt.PinCode = "1234"
         tt.AuthMethod = "AltinnPin"
-        tt.LanguageID = 1044
+        tt.LanguageID = LanguageType.NorwegianNO
     End Sub
 
     Private Sub Store(id As Integer, subject As String, text As String)

@@ -794,7 +794,7 @@ Namespace Altinn_CorrespondenceExternalBasic
     End Class
     
     ''' <summary>
-    ''' Result of ArchiveCorrespondenceForEndUserSystemBasic; no job reads its members.
+    ''' Result of ArchiveCorrespondenceForEndUserSystemBasic; nothing in the library reads its members.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _

@@ -30,14 +30,14 @@ Public Class talmeLio
         _ttAuthMethod = ttInterface._ttAuthMethod
 
         Dim req = New AuthenticationChallengeRequestBE()
-        Dim _ttAuthPin As String = "AltinnPin"
+        Dim authMethod As String = "AltinnPin"
         ' Any other method value falls back to "AltinnPin".
-        If _ttAuthMethod = "SMSPin" Then _ttAuthPin = "SMSPin"
-        If _ttAuthMethod = "TaxPin" Then _ttAuthPin = "TaxPin"
+        If _ttAuthMethod = "SMSPin" Then authMethod = "SMSPin"
+        If _ttAuthMethod = "TaxPin" Then authMethod = "TaxPin"
         req.UserSSN = _ttUserID
         req.UserPassword = _ttPassWD
         req.SystemUserName = _ttSystemID
-        req.AuthMethod = _ttAuthPin
+        req.AuthMethod = authMethod
         _ttAuthMethod = req.AuthMethod
         Try
             Dim res As AuthenticationChallengeBE = Nothing

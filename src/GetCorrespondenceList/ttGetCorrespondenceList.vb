@@ -56,7 +56,7 @@ Namespace GetCorrespondenceList
                     corrForEndUser = wcfClient.GetCorrespondenceForEndUserSystemsBasicV2(actualBasicRequest).Body.GetCorrespondenceForEndUserSystemsBasicV2Result
                 End Using
                 Dim serializer As Serialization.XmlSerializer
-                Dim ns As IO.StringWriter
+                Dim writer As IO.StringWriter
 
 
                 Dim corr = corrForEndUser?.Correspondence
@@ -64,10 +64,10 @@ Namespace GetCorrespondenceList
 
 
                     serializer = New Serialization.XmlSerializer(corr.GetType)
-                    ns = New IO.StringWriter
+                    writer = New IO.StringWriter
 
-                    serializer.Serialize(ns, corr)
-                    Return ns.ToString
+                    serializer.Serialize(writer, corr)
+                    Return writer.ToString
                 Else
                     Return "Empty (GetCorrespondence)"
                 End If

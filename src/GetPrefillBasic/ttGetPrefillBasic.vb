@@ -51,7 +51,7 @@ Namespace GetPrefillBasic
                 Dim wcfClient As New Altinn_GetPrefillDataBasicV2.PreFillEUSExternalBasicClient(webBinding, endpt)
 
                 Dim preFillRequestBEList As New Altinn_GetPrefillDataBasicV2.PreFillRequestBEList
-                Dim prefillData As New Altinn_GetPrefillDataBasicV2.PrefillDataBEv2
+                Dim prefillData As Altinn_GetPrefillDataBasicV2.PrefillDataBEv2
                 Dim prefillAllDataV2 As Boolean = True
 
                 'Bruker GetPrefillDataBasicV2 for å returnere checkboxfields
@@ -59,7 +59,7 @@ Namespace GetPrefillBasic
                     prefillData = wcfClient.GetPrefillDataBasicV2(_SystemName, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, _ttOrganisasjonsNr, _ttServiceCode, _ttServiceEdition, preFillRequestBEList, prefillAllDataV2)
                 End Using
 
-                Dim prefillformtaskbe As New Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
+                Dim prefillformtaskbe As Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
 
                 ' If the service returns Nothing, this line throws, and the caught message is
                 ' returned.
@@ -77,15 +77,15 @@ Namespace GetPrefillBasic
 
 
                     Dim serializer As XmlSerializer
-                    Dim ns As StringWriter
+                    Dim writer As StringWriter
 
                     serializer = New XmlSerializer(prefillformtaskbe.GetType)
-                    ns = New StringWriter
+                    writer = New StringWriter
 
                     ' Writing to a StringWriter makes the XML declaration say utf-16.
-                    serializer.Serialize(ns, prefillformtaskbe)
+                    serializer.Serialize(writer, prefillformtaskbe)
 
-                    Return ns.ToString
+                    Return writer.ToString
                 Else
                     Return "Empty"
                 End If

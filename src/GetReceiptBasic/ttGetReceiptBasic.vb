@@ -48,14 +48,14 @@ Namespace GetReceiptBasic
                     If Not receiptBE.ReceiptText Is Nothing Then
 
                         Dim serializer As Serialization.XmlSerializer
-                        Dim ns As IO.StringWriter
+                        Dim writer As IO.StringWriter
 
                         serializer = New Serialization.XmlSerializer(receiptBE.GetType)
-                        ns = New IO.StringWriter
+                        writer = New IO.StringWriter
                         ' Writing to a StringWriter makes the XML declaration say utf-16.
-                        serializer.Serialize(ns, receiptBE)
+                        serializer.Serialize(writer, receiptBE)
 
-                        strXMLOut = ns.ToString
+                        strXMLOut = writer.ToString
 
                         REM vi lar den returnere xml-string vi
 

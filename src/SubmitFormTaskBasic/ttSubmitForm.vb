@@ -131,7 +131,7 @@ Namespace SubmitFormTaskBasic
                 End Using
 
                 REM Convert ReceiptBE to XML and handover to XMLData to present
-                REM see ReceiptExternal.wsdl and ReceiptExternalEBE for the objects
+                REM see ReceiptExternal.wsdl and ReceiptExternalBE for the objects
 
                 If Not receiptBE Is Nothing Then
                     ' The whole receipt object is serialized, not just ReceiptText. A receipt
@@ -139,14 +139,14 @@ Namespace SubmitFormTaskBasic
                     If Not receiptBE.ReceiptText Is Nothing Then
 
                         Dim serializer As Serialization.XmlSerializer
-                        Dim ns As IO.StringWriter
+                        Dim writer As IO.StringWriter
 
                         serializer = New Serialization.XmlSerializer(receiptBE.GetType)
-                        ns = New IO.StringWriter
+                        writer = New IO.StringWriter
                         ' Writing to a StringWriter makes the XML declaration say utf-16.
-                        serializer.Serialize(ns, receiptBE)
+                        serializer.Serialize(writer, receiptBE)
 
-                        XMLData = ns.ToString
+                        XMLData = writer.ToString
 
                     End If
 

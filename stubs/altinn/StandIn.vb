@@ -1,5 +1,5 @@
 ' Stand-in for Altinn's SOAP services: not Altinn, a small server for talmeLio's tests and example.
-' It answers the five operations that the library's jobs call, as SOAP 1.1 over HTTPS, dispatched
+' It answers the five operations that the library calls, as SOAP 1.1 over HTTPS, dispatched
 ' by the SOAPAction header, and reads each request and writes each reply with the library's own
 ' data contract classes. Start: dotnet run --project stubs/altinn -- --urls https://127.0.0.1:5443
 ' --data stubs/altinn/data (the certificate comes from the Kestrel settings, see README).
@@ -72,7 +72,7 @@ Public Module StandIn
         Catch ex As AltinnFaultException
             reply = Envelope(Sub(w) Fault(w, ex.Message, New Altinn_SystemAuthentication.AltinnFault With {.AltinnErrorMessage = ex.Message}))
         End Try
-        ctx.Response.StatusCode = If(reply.Contains("<s:Fault>"), 500, 200)
+        ctx.Response.StatusCode = If(reply.Contains("<s:Fault>"), StatusCodes.Status500InternalServerError, StatusCodes.Status200OK)
         ctx.Response.ContentType = "text/xml; charset=utf-8"
         Await ctx.Response.WriteAsync(reply)
     End Function
@@ -130,8 +130,8 @@ Public Module StandIn
     Private Function GetPrefill(op As XmlElement) As String
         Dim req = Read(Of Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicV2RequestBody)(op)
         Dim tasks As New Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List
-        For Each kept In DataFiles(Of Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List)("PreFillFormTaskBEv2List")
-            tasks.AddRange(kept.Where(Function(t) t.Reportee = req.ReporteeNumber AndAlso t.ExternalServiceCode = req.ExternalServiceCode AndAlso
+        For Each fileTasks In DataFiles(Of Altinn_GetPrefillDataBasicV2.PreFillFormTaskBEv2List)("PreFillFormTaskBEv2List")
+            tasks.AddRange(fileTasks.Where(Function(t) t.Reportee = req.ReporteeNumber AndAlso t.ExternalServiceCode = req.ExternalServiceCode AndAlso
                                                   t.ExternalServiceEditionCode = req.ExternalServiceEditionCode))
         Next
         Dim res As New Altinn_GetPrefillDataBasicV2.GetPrefillDataBasicV2ResponseBody With {
