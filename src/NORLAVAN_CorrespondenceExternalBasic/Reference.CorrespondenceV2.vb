@@ -72,9 +72,9 @@ Namespace NORLAVAN_CorrespondenceExternalBasic
                 Return Me.CorrespondenceField
             End Get
             Set
-                ' Compares by reference only. Assigning the same list instance raises nothing, and
-                ' adding or removing items inside the current list never notifies. Any new list
-                ' instance notifies, even one with identical items.
+                ' Compares by reference only. Assigning the same instance raises nothing, and
+                ' changing members inside the current correspondence never notifies. Any new
+                ' instance notifies, even one with identical values.
                 If (Object.ReferenceEquals(Me.CorrespondenceField, value) <> true) Then
                     Me.CorrespondenceField = value
                     Me.RaisePropertyChanged("Correspondence")
