@@ -48,14 +48,12 @@ Namespace GetPrefillBasic
                 _ttServiceCode = ttInterface._ttServiceCode
                 _ttServiceEdition = ttInterface._ttServiceEdition
 
-                Dim wcfClient As New Altinn_GetPrefillDataBasicV2.PreFillEUSExternalBasicClient(webBinding, endpt)
-
                 Dim preFillRequestBEList As New Altinn_GetPrefillDataBasicV2.PreFillRequestBEList
                 Dim prefillData As Altinn_GetPrefillDataBasicV2.PrefillDataBEv2
                 Dim prefillAllDataV2 As Boolean = True
 
                 'Bruker GetPrefillDataBasicV2 for å returnere checkboxfields
-                Using wcfClient
+                Using wcfClient As New Altinn_GetPrefillDataBasicV2.PreFillEUSExternalBasicClient(webBinding, endpt)
                     prefillData = wcfClient.GetPrefillDataBasicV2(_SystemName, _SystemPW, _ttUserID, _ttPassWD, _ttPinCode, _ttAuthMethod, _ttOrganisasjonsNr, _ttServiceCode, _ttServiceEdition, preFillRequestBEList, prefillAllDataV2)
                 End Using
 

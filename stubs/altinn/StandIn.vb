@@ -166,8 +166,7 @@ Public Module StandIn
     End Function
 
     Private Sub Write(w As XmlWriter, value As Object, name As String, ns As String)
-        Dim serializer As New DataContractSerializer(value.GetType(), name, ns)
-        serializer.WriteObject(w, value)
+        Call New DataContractSerializer(value.GetType(), name, ns).WriteObject(w, value)
     End Sub
 
     Private Sub Fault(w As XmlWriter, message As String, detail As Object)
